@@ -1,0 +1,38 @@
+Imports System.Net.Mail
+Imports System.Security.Cryptography
+
+Imports LorroZo.TELTANORNetShared
+
+Public Class TELTANORMailManager
+    Private Shared _isBusy As Boolean
+    Public Shared ReadOnly Property IsBusy As Boolean
+        Get
+            Return _isBusy
+        End Get
+    End Property
+    Public Shared Function SendMail(senderEmail As String, addressee As String, subject As String, Msg As String) As Boolean
+        Dim flgSent As Boolean = False
+        Dim blnSendCopyToTELTANOR As Boolean = False
+        Dim emailCopyLogged As Boolean = False
+        Try
+            ' Set before the message is built, so IsBusy stays True for the whole send; both exits
+            ' clear it.
+            _isBusy = True
+            Dim EmailManager As New System.Net.Mail.MailMessage()
+            EmailManager.From = New MailAddress(senderEmail)
+            EmailManager.To.Add(addressee)
+            EmailManager.Subject = subject
+            EmailManager.Body = Msg
+            Dim smtpClient As New SmtpClient("smtp.example")
+            ' Send blocks until the server answers. Any exception, including a malformed or empty
+            ' sender or recipient address, ends in the catch and returns False.
+            smtpClient.Send(EmailManager)
+            _isBusy = False
+            Return True
+        Catch ex As Exception
+            _isBusy = False
+            Return False
+        End Try
+
+    End Function
+End Class

@@ -1,0 +1,142 @@
+Namespace UserSecurity
+    ''' <summary>
+    ''' Holds the user's security flags in shared fields for the whole process. Every reader sees
+    ''' whatever the last LoadUserSec call stored.
+    ''' </summary>
+    Public Class ARS020
+
+        ''' <summary>
+        ''' Gets access flag
+        ''' </summary>
+        Public Shared Property access_flag() As String
+            Get
+                Return _access_flag
+            End Get
+
+            Set(ByVal Value As String)
+                _access_flag = Value
+            End Set
+        End Property
+        Private Shared _access_flag As String = "N"
+
+
+        ''' <summary>
+        ''' Gets dist flag
+        ''' </summary>
+        Public Shared Property dist_flag() As String
+            Get
+                Return _dist_flag
+            End Get
+
+            Set(ByVal Value As String)
+                _dist_flag = Value
+            End Set
+        End Property
+        Private Shared _dist_flag As String = "0"
+
+
+        ''' <summary>
+        ''' Gets add flag
+        ''' </summary>
+        Public Shared Property add_flag() As String
+            Get
+                Return _add_flag
+            End Get
+
+            Set(ByVal Value As String)
+                _add_flag = Value
+            End Set
+        End Property
+        Private Shared _add_flag As String = "Y"
+
+
+        ''' <summary>
+        ''' Gets inspect flag
+        ''' </summary>
+        Public Shared Property inspect_flag() As String
+            Get
+                Return _inspect_flag
+            End Get
+
+            Set(ByVal Value As String)
+                _inspect_flag = Value
+            End Set
+        End Property
+        Private Shared _inspect_flag As String = "Y"
+
+
+        ''' <summary>
+        ''' Gets change flag
+        ''' </summary>
+        Public Shared Property change_flag() As String
+            Get
+                Return _change_flag
+            End Get
+
+            Set(ByVal Value As String)
+                _change_flag = Value
+            End Set
+        End Property
+        Private Shared _change_flag As String = "Y"
+
+
+        ''' <summary>
+        ''' Gets delete flag
+        ''' </summary>
+        Public Shared Property delete_flag() As String
+            Get
+                Return _delete_flag
+            End Get
+
+            Set(ByVal Value As String)
+                _delete_flag = Value
+            End Set
+        End Property
+        Private Shared _delete_flag As String = "Y"
+
+
+        Public Shared Property all_data() As String
+            Get
+                Return _all_data
+            End Get
+
+            Set(ByVal Value As String)
+                _all_data = Value
+            End Set
+        End Property
+        ''' <summary>
+        ''' Positions are 0 access, 1 dist, 3 add, 4 inspect, 5 change and 6 delete. Position 2 is
+        ''' not read, and the whole string is 7 characters.
+        ''' </summary>
+        Private Shared _all_data As String = "N0 YYYY"
+
+
+        ''' <summary>
+        ''' Needs at least 7 characters. With a shorter string or Nothing, Substring throws part way
+        ''' through and only the flags read before that point are updated.
+        ''' </summary>
+        Public Shared Sub LoadUserSec(ByVal strValues As String)
+            Try
+                _access_flag = strValues.Substring(0, 1)
+                _dist_flag = strValues.Substring(1, 1)
+                _add_flag = strValues.Substring(3, 1)
+                _inspect_flag = strValues.Substring(4, 1)
+                _change_flag = strValues.Substring(5, 1)
+                _delete_flag = strValues.Substring(6, 1)
+            Catch ex As System.Exception
+            Finally
+                ' Set even when parsing fails, so all_data can disagree with the individual flags.
+                _all_data = strValues
+            End Try
+        End Sub
+
+        ''' <summary>
+        ''' Returns the raw string last stored. Setting a flag property does not change it.
+        ''' </summary>
+        Public Shared Overloads Function ToString() As String
+            Return _all_data
+        End Function
+
+    End Class
+
+End Namespace
