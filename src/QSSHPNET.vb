@@ -744,7 +744,7 @@ Public Class QSSHPNET
     ''' <returns>HP formatted time in form of string.</returns>
     ''' <remarks></remarks>
     Public Shared Function VBTimeToHPUnsignedNum(ByVal Value As Date) As String
-        Return VarToHPUnsignedNum(Microsoft.VisualBasic.Format(Value, "HHMM"), 4, 0)
+        Return VarToHPUnsignedNum(Microsoft.VisualBasic.Format(Value, "HHmm"), 4, 0)
     End Function
 
     ''' <summary>
