@@ -348,7 +348,7 @@ Partial Public NotInheritable Class QSSXDSProxy
         End Try
     End Sub
 
-    Private Shared Sub _XDSRequest_BadSessID()
+    Private Shared Sub _XDSRequest_BadSessID() Handles _XDSRequest.BadSessID
         TELTANORGlobal.__ClientXDSCallBack.XDS_CB_BadSessionID(GetType(QSSXDSProxy))
     End Sub
 
@@ -356,7 +356,7 @@ Partial Public NotInheritable Class QSSXDSProxy
     ''' This instance's MF flag is cleared before the client is notified, so the callback already
     ''' sees False.
     ''' </summary>
-    Private Shared Sub _XDSRequest_DoneGettingMF()
+    Private Shared Sub _XDSRequest_DoneGettingMF() Handles _XDSRequest.DoneGettingMF
         TELTANORGlobal.__QCCGettingMF(_QCCInstanceID) = False
         TELTANORGlobal.__ClientXDSCallBack.XDS_CB_DoneGettingMF(GetType(QSSXDSProxy))
     End Sub
@@ -365,7 +365,7 @@ Partial Public NotInheritable Class QSSXDSProxy
     ''' Rebuilds one entry from the flattened event arguments and hands it to the structured
     ''' handler.
     ''' </summary>
-    Private Shared Sub _XDSRequest_DoneGettingSettingsDOTNETAll(ByRef userID As String, ByRef appID As String, ByRef modID As String, ByRef section As String, ByRef key As String, ByRef value As String, ByRef desc As String, ByRef booLastOne As Boolean)
+    Private Shared Sub _XDSRequest_DoneGettingSettingsDOTNETAll(ByRef userID As String, ByRef appID As String, ByRef modID As String, ByRef section As String, ByRef key As String, ByRef value As String, ByRef desc As String, ByRef booLastOne As Boolean) Handles _XDSRequest.DoneGettingSettingsDOTNETAll
         Try
             Dim se As New QSSXDS.udtSettingEntry
             se.UserID = userID
@@ -386,7 +386,7 @@ Partial Public NotInheritable Class QSSXDSProxy
     ''' only if the server sends normalised IDs, section and key.
     ''' </summary>
     Private Shared Sub _XDSRequest_DoneGettingSettings(ByRef SE As QSSXDS.udtSettingEntry,
-                                           ByRef booLastOne As Boolean)
+                                           ByRef booLastOne As Boolean) Handles _XDSRequest.DoneGettingSettings
 
         ReDim Preserve _SettingsEntry(UBound(_SettingsEntry) + 1)
         _SettingsEntry(UBound(_SettingsEntry)) = SE
@@ -419,7 +419,7 @@ Partial Public NotInheritable Class QSSXDSProxy
     ''' <summary>
     ''' The flag is set before the callback, so the client already sees it True.
     ''' </summary>
-    Private Shared Sub _XDSRequest_DoneUpdatingSettings()
+    Private Shared Sub _XDSRequest_DoneUpdatingSettings() Handles _XDSRequest.DoneUpdatingSettings
         TELTANORGlobal.__DoneUpdatingSettings = True
         TELTANORGlobal.__ClientXDSCallBack.XDS_CB_DoneUpdatingSettings(GetType(QSSXDSProxy))
     End Sub
@@ -623,7 +623,9 @@ Partial Public NotInheritable Class QSSXDSProxy
                 lstTagData(0) = " "
             End If
         End If
-
+        CObj(ctl).Items.Clear()
+        CObj(ctl).Items.AddRange(lstItemData)
+        ctl.Tag = lstTagData
 
         Exit Sub
 LoadCtlFromMFError:
@@ -645,7 +647,7 @@ LoadCtlFromMFError:
                 Next lngCounter2
                 strArray(LBound(strArray)) = ""
             End If
-            If direction Then
+            If direction = TELTANOREnumerations.enumShiftArrayFlags.Up Then
                 'shift everything up on index 
                 For lngCounter2 = LBound(strArray) + 1 To UBound(strArray)
                     strArray(lngCounter2 - 1) = strArray(lngCounter2)
@@ -1021,11 +1023,11 @@ LoadCtlFromMFError:
 
 #End Region
 #Region "MFStatus"
-    Private Shared Sub _XDSRequest_MFStatus(ByRef CurrentFile As String)
+    Private Shared Sub _XDSRequest_MFStatus(ByRef CurrentFile As String) Handles _XDSRequest.MFStatus
         TELTANORGlobal.__ClientXDSCallBack.XDS_CB_MFStatus(GetType(QSSXDSProxy), CurrentFile)
     End Sub
 
-    Private Shared Sub _XDSRequest_RequestSettingsStatus()
+    Private Shared Sub _XDSRequest_RequestSettingsStatus() Handles _XDSRequest.RequestSettingsStatus
         TELTANORGlobal.__ClientXDSCallBack.XDS_CB_RequestSettingsStatus(GetType(QSSXDSProxy))
     End Sub
 #End Region
@@ -2497,7 +2499,7 @@ LoadCtlFromMFError:
     ''' <summary>
     ''' A list shared by all callers; each event handler below walks it on a thread-pool task.
     ''' </summary>
-    Private Shared __activityMonitors As List(Of ActivityMonitor)
+    Private Shared __activityMonitors As New List(Of ActivityMonitor)
 
     Friend Shared Sub StartMonitoring(ByVal monitor As ActivityMonitor)
         Try
@@ -2524,7 +2526,7 @@ LoadCtlFromMFError:
         End Try
     End Sub
 
-    Private Shared Sub _XDSRequest_ActivityDetected(ByVal sender As Object, ByVal localTime As Object)
+    Private Shared Sub _XDSRequest_ActivityDetected(ByVal sender As Object, ByVal localTime As Object) Handles _XDSRequest.ActivityDetected
         ' Listeners are called on a thread-pool thread, not the one that raised the event, so a
         ' listener that touches controls must marshal to the UI thread. If the list changes
         ' mid-loop, the enumerator throws and the catch stops delivery to the remaining monitors.
@@ -2540,7 +2542,7 @@ LoadCtlFromMFError:
                               End Sub)
     End Sub
 
-    Private Shared Sub _XDSRequest_DeactivateApplication(ByVal sender As Object, ByVal e As Object)
+    Private Shared Sub _XDSRequest_DeactivateApplication(ByVal sender As Object, ByVal e As Object) Handles _XDSRequest.DeactivateApplication
         Task.Factory.StartNew(Sub()
                                   Try
                                       For Each monitor As ActivityMonitor In __activityMonitors
@@ -2553,7 +2555,7 @@ LoadCtlFromMFError:
                               End Sub)
     End Sub
 
-    Private Shared Sub _XDSRequest_KillApplication(ByVal sender As Object, ByVal e As Object)
+    Private Shared Sub _XDSRequest_KillApplication(ByVal sender As Object, ByVal e As Object) Handles _XDSRequest.KillApplication
         Task.Factory.StartNew(Sub()
                                   Try
                                       For Each monitor As ActivityMonitor In __activityMonitors
@@ -2566,7 +2568,7 @@ LoadCtlFromMFError:
                               End Sub)
     End Sub
 
-    Private Shared Sub _XDSRequest_ReactivateApplication(ByVal sender As Object, ByVal e As Object)
+    Private Shared Sub _XDSRequest_ReactivateApplication(ByVal sender As Object, ByVal e As Object) Handles _XDSRequest.ReactivateApplication
         Task.Factory.StartNew(Sub()
                                   Try
                                       For Each monitor As ActivityMonitor In __activityMonitors
@@ -2582,7 +2584,7 @@ LoadCtlFromMFError:
     ''' <summary>
     ''' The idle time is passed on as text, so 1500 becomes "1500 ms idle."
     ''' </summary>
-    Private Shared Sub _XDSRequest_TimeElapsedSinceLastInput(ByVal sender As Object, ByVal timeInMilliSeconds As Integer)
+    Private Shared Sub _XDSRequest_TimeElapsedSinceLastInput(ByVal sender As Object, ByVal timeInMilliSeconds As Integer) Handles _XDSRequest.TimeElapsedSinceLastInput
         Task.Factory.StartNew(Sub()
                                   Dim msg As String
                                   Try

@@ -92,22 +92,22 @@ Partial Public NotInheritable Class TELTANORClass
     Public Shared Sub SetGlobalSocketInfo(info As GlobalSocketInfo)
 
 
-        SessionID = info.SessionID
-        UserDiNo = info.UserDiNo
-        UserYear = info.UserYear
-        UserSite = info.UserSite
-        UserXrefNo = info.UserXrefNo
-        Server = info.SERVER_VERSION_INFO
-        TELTANORMode = info.TELTANORMode
+        _XDSMessage.strSessID = info.SessionID
+        _XDSMessage.strUserDiNo = info.UserDiNo
+        _XDSMessage.strUserYear = info.UserYear
+        _XDSMessage.strUserSite = info.UserSite
+        _XDSMessage.strUserXrefNo = info.UserXrefNo
+        _XDSMessage.strServer = info.SERVER_VERSION_INFO
+        _XDSMessage.strTELTANORMode = info.TELTANORMode
         ' CInt throws OverflowException when the Long is outside the Integer range, and nothing in
         ' this method catches it.
-        ConnectionWaitTime = CInt(info.ConnectionWaitTime)
-        CanLog = info.EnableLogging
+        _XDSMessage.lngConnectionWaitTime = CInt(info.ConnectionWaitTime)
+        _XDSMessage.booCanLog = info.EnableLogging
         ' Goes through the ServerDataType setter, so this value is only returned while XDSMessage
         ' reports an empty strServerDataType.
         ServerDataType = info.ServerDataType
-        UserName = info.Username
-        ServerUserName = info.ServerUsername
+        _XDSMessage.strUserName = info.Username
+        _XDSMessage.strServerUserName = info.ServerUsername
 
     End Sub
 
@@ -1086,7 +1086,7 @@ Partial Public NotInheritable Class TELTANORClass
             Dim i As Integer = _XDSMessage.lngQCCInstanceID
 
             If hWndfrmMain = 0 Then
-                If _MainForm IsNot Nothing Then hWndfrmMain = CInt(_MainForm.Handle)
+                If _MainForm IsNot Nothing Then _XDSMessage.lnghWndfrmMain = CInt(_MainForm.Handle)
             End If
 
 

@@ -55,6 +55,15 @@ Public Class TELTANORCollectionNET
         _TELTANORCollection.Add(newItem, key)
     End Sub
 
+    ''' <summary>
+    ''' The item of a 1-based index or of a key.
+    ''' </summary>
+    Public ReadOnly Property Item(ByVal indexOrKey As Object) As Object
+        Get
+            Return _TELTANORCollection.Item(indexOrKey)
+        End Get
+    End Property
+
     Public Sub Clear()
         _TELTANORCollection.Clear()
     End Sub

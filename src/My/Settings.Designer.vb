@@ -43,6 +43,24 @@ Namespace My
                 Return defaultInstance
             End Get
         End Property
+
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("C:\TELTANOR")>  _
+        Public ReadOnly Property TELTANORPathDataRoot() As String
+            Get
+                Return CType(Me("TELTANORPathDataRoot"),String)
+            End Get
+        End Property
+
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("5000")>  _
+        Public ReadOnly Property XDSAliveInterval() As Integer
+            Get
+                Return CType(Me("XDSAliveInterval"),Integer)
+            End Get
+        End Property
     End Class
 End Namespace
 
