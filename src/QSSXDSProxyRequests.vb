@@ -9,7 +9,7 @@ Partial Public NotInheritable Class QSSXDSProxy
     Friend Shared Sub ProcessPresetRequest(ByRef record As TELTANORDataStructures.typPreset_Rec_Type, ByVal tags As Dictionary(Of String, String), ByVal parms As Dictionary(Of String, String))
         Dim colTo As New TELTANORKernel.TELTANORCollection
         Dim colFrom As New TELTANORKernel.TELTANORCollection
-        Dim boxed As Object = record
+        Dim boxed As ValueType = record
         Dim fields = GetType(TELTANORDataStructures.typPreset_Rec_Type).GetFields
 
         colTo.Add("ProcessPreset", "CMD")

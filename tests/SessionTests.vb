@@ -64,7 +64,7 @@ Public Class SessionTests
         TELTANORClass.HelpAddRequest(" OPEN ", "CoreFin", "GL010", "MT")
         TELTANORClass.HelpAddRequest(HelpMode.HelpOpen, HelpManuals.hrintro, "EMP", HelpKeyType.MasterFile)
         TELTANORClass.HELPMakeRequest("open|corefin")
-        Assert.Equal({"HelpAddRequest open|corefin|GL010|mt", "HelpAddRequest open|hrintro|EMP|mf", "HELPADD|open|corefin"}, QSSXDS.XDSMessage.Received)
+        Assert.Equal({"HelpAddRequest open|corefin|GL010|mt", "HelpAddRequest open|hrintro|EMP|mf", "CMD=HELPADD|HELPPARMS=open|corefin"}, QSSXDS.XDSMessage.Received)
 
         Dim boxes = Caller.Answering("OK", Sub()
                                                TELTANORClass.HelpAddRequest("close", "", "", "")

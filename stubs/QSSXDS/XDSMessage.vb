@@ -105,12 +105,13 @@ Namespace QSSXDS
         End Sub
 
         ''' <summary>
-        ''' Carries out the command named by the CMD entry of qcolTo; replies go into qcolFrom.
+        ''' Carries out the command named by the CMD entry of qcolTo; replies go into qcolFrom. The
+        ''' command's text entries are kept in Received as key=value, joined by "|".
         ''' </summary>
         Public Sub MessageToXDS(ByVal qcolTo As TELTANORKernel.TELTANORCollection, ByVal qcolFrom As TELTANORKernel.TELTANORCollection)
             Dim parts As New List(Of String)
             For i = 1 To qcolTo.Count
-                If TypeOf qcolTo(i) Is String Then parts.Add(CStr(qcolTo(i)))
+                If TypeOf qcolTo(i) Is String Then parts.Add(qcolTo.KeyAt(i) & "=" & CStr(qcolTo(i)))
             Next
             Received.Add(String.Join("|", parts))
             Select Case CStr(qcolTo("CMD"))

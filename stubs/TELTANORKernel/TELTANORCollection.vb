@@ -42,6 +42,13 @@ Namespace TELTANORKernel
             End Get
         End Property
 
+        ''' <summary>
+        ''' The key of a 1-based index, or Nothing.
+        ''' </summary>
+        Friend Function KeyAt(ByVal index As Integer) As String
+            Return _keys(index - 1)
+        End Function
+
         Public Sub Clear()
             _items.Clear()
             _keys.Clear()
