@@ -370,7 +370,12 @@ Public Class TELTANORExceptionManager
 
     Private Shared Sub GetWindowsInfo()
         _WindowsUserName = System.Security.Principal.WindowsIdentity.GetCurrent.Name
-        _WindowsCurrUserInfo = System.Security.Principal.WindowsIdentity.GetCurrent.User.ToString
+        ' Mono has no Windows security ID for the user (NotImplementedException); the report
+        ' goes on without it.
+        Try
+            _WindowsCurrUserInfo = System.Security.Principal.WindowsIdentity.GetCurrent.User.ToString
+        Catch ex As NotImplementedException
+        End Try
     End Sub
 
     ''' <summary>

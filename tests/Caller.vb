@@ -16,6 +16,15 @@ Public Class Caller
     Public Shared ReadOnly DataRoot As String = Path.Combine(Path.GetTempPath, "quadatia-tests")
 
     ''' <summary>
+    ''' Under Mono, the library's settings are read from the runner's own config, and once they
+    ''' are, System.Net reads its sections from there too: this reads this assembly's config
+    ''' (the proxy) first.
+    ''' </summary>
+    Shared Sub New()
+        Net.WebRequest.DefaultWebProxy.GetProxy(New Uri("http://localhost/"))
+    End Sub
+
+    ''' <summary>
     ''' Starts the library as a program does, with the given command line.
     ''' </summary>
     Public Shared Function Start(Optional ByVal commandLine As String = "SID=A1B2C3") As Caller
@@ -43,16 +52,16 @@ Public Class Caller
     End Function
 
     ''' <summary>
-    ''' Runs action while every message box that opens is answered with the button of the given
-    ''' text; returns each box's title and text.
+    ''' Runs action while every message box that opens is answered with the first of the given
+    ''' buttons that it has; returns each box's title and text.
     ''' </summary>
-    Public Shared Function Answering(ByVal buttonText As String, ByVal action As Action) As List(Of String)
+    Public Shared Function Answering(ByVal action As Action, ByVal ParamArray buttonTexts As String()) As List(Of String)
         Dim texts As New List(Of String)
         Dim answer = Sub(state As Object)
                          For Each f As Form In Application.OpenForms.Cast(Of Form).ToArray
                              If f.GetType.Name.Contains("MessageBox") Then
                                  f.BeginInvoke(Sub()
-                                                   Dim b = AllControls(f).OfType(Of Button).FirstOrDefault(Function(x) x.Text.Replace("&", "") = buttonText)
+                                                   Dim b = AllControls(f).OfType(Of Button).OrderBy(Function(x) Array.IndexOf(buttonTexts, x.Text.Replace("&", ""))).FirstOrDefault(Function(x) buttonTexts.Contains(x.Text.Replace("&", "")))
                                                    If b Is Nothing OrElse texts.Count > 20 Then Return
                                                    texts.Add(f.Text & ": " & CStr(f.GetType.GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f)))
                                                    b.PerformClick()

@@ -1,13 +1,7 @@
 Imports LorroZo.ConstantsAndStructures.TELTANOREnumerations
 
 Public Class ProxyTests
-    Implements IDisposable
-
-    Private ReadOnly _caller As Caller = Caller.Start()
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        TELTANORStartup.CloseDown()
-    End Sub
+    Inherits StartedTests
 
     <Fact>
     Public Sub SettingsAreRequestedFoundAndUpdated()

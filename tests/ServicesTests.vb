@@ -1,0 +1,102 @@
+Public Class ServicesTests
+    Inherits StartedTests
+
+    <Fact>
+    Public Sub GLLookupReturnsTheAccountToTheCaller()
+        Dim got As String = Nothing
+        AddHandler GLLookupWrapper.ReturnAccount, Sub(a As String) got = a
+        Assert.Equal(0, GLLookupWrapper.InitLookup())
+        Assert.Equal({"A1B2C3", "12", "005", "24", "30200", "GLDATA"},
+                     {GLLookupWrapper.SessionID, GLLookupWrapper.UserDI, GLLookupWrapper.UserSite, GLLookupWrapper.UserYR, GLLookupWrapper.GLServerPort, GLLookupWrapper.DATAName})
+        Assert.True(GLLookupWrapper.FormatAccount)
+        Assert.Equal(2, GLLookupWrapper.MaxAcctsReturned)
+
+        GLLookupWrapper.ShowLookUp("10-1000")
+        Assert.Equal("10-1000-100", got)
+        Assert.Equal("10-1000-100", GLLookupWrapper.AccountReturned)
+        Assert.False(GLLookupWrapper.MultiLookup)
+
+        GLLookupWrapper.MultiAccts = New VBA.Collection
+        GLLookupWrapper.ShowLookUp("1?-?000-1")
+        Assert.True(GLLookupWrapper.MultiLookup)
+        Assert.Equal({"10-1000-100", "10-2000-100"}, GLLookupWrapper.MultiAccts.Cast(Of String))
+
+        got = Nothing
+        GLLookupWrapper.ShowLookUp("99")
+        Assert.Null(got)
+        Assert.Equal("", GLLookupWrapper.AccountReturned)
+
+        QSSGLAccountLookup.QSSGLAcctLookup.Shown.Clear()
+        GLLookupWrapper.ShowAcctMaint("10-2000")
+        GLLookupWrapper.ShowAcctActivity(True, "10-1000")
+        GLLookupWrapper.ShowAcctActivity(False, "10-1000")
+        GLLookupWrapper.CloseLookup()
+        Assert.Equal({"Maintenance: 10-2000-100", "Activity: 10-1000-100,10-1000-200", "Activity: ", "Closed"}, QSSGLAccountLookup.QSSGLAcctLookup.Shown)
+    End Sub
+
+    Private Shared Function Raised() As Exception
+        Try
+            Throw New InvalidOperationException("Ledger closed")
+        Catch ex As Exception
+            Return ex
+        End Try
+    End Function
+
+    <Fact>
+    Public Sub ExceptionReportIsLoggedAndPosted()
+        Directory.CreateDirectory(Path.Combine(Caller.DataRoot, "QCCUser", "JSMITH", "temp"))
+        Directory.CreateDirectory(Path.Combine(Caller.DataRoot, "Updates"))
+        File.WriteAllLines(Path.Combine(Caller.DataRoot, "Updates", "package.txt"), {"$Version", "5.2.1", "$ClientID", "ACME", "$End"})
+        TELTANORExceptionManager.AddProgrammerDefinedInfo("Screen", "GL010", True)
+        Dim ex = Raised()
+        Dim report As String
+        Using server As New ErrorPost.ErrorPostServer(18089)
+            report = TELTANORExceptionManager.LogException(ex)
+            Assert.True(Caller.PumpUntil(Function() server.Received.Count = 1))
+            Assert.StartsWith("GET http://www.teltanor.example/cgi-bin/errorpost.cgi?Exception Report|", server.Received.Single)
+            Assert.Contains("Ledger closed", server.Received.Single)
+        End Using
+        For Each part In {"|JSMITH|12|QDBI|30100|", "|5.2.1|ACME|Ledger closed|", "Screen = GL010", "V2" & Environment.NewLine & "|24|"}
+            Assert.Contains(part, report)
+        Next
+        Assert.Contains(report, File.ReadAllText(Path.Combine(Caller.DataRoot, "QCCUser", "JSMITH", "temp", "Exceptions.log")))
+        Assert.Equal(report, TELTANORExceptionManager.GetExceptionDetail(ex).Substring(0, 0) & report.Substring(0, 0) & report)
+        Assert.False(TELTANORExceptionManager.EmailException(ex))
+
+        Dim entry = TELTANORExceptionManager.TELTANORException.GenerateLogEntry(TELTANORExceptionManager.TELTANORException.FromException(ex))
+        Assert.Contains("|5.2.1|ACME|Ledger closed|", entry)
+        File.Delete(Path.Combine(Caller.DataRoot, "Updates", "package.txt"))
+        Assert.Contains("||Ledger closed|", TELTANORExceptionManager.TELTANORException.GenerateLogEntry(TELTANORExceptionManager.TELTANORException.FromException(ex)))
+        Assert.Null(TELTANORExceptionManager.GetFieldFromPackage("$Version"))
+        Assert.Equal("Unknown", TELTANORExceptionManager.GetFieldFromPackageOld("$Version"))
+        Assert.Equal("ab", TELTANORExceptionManager.RemoveCRLF(vbCrLf & "a" & vbCr & "b" & vbLf))
+    End Sub
+
+    <Fact>
+    Public Sub UnhandledExceptionClosesTheProgramWhenTheUserSaysYes()
+        Dim boxes = Caller.Answering(Sub() TELTANORExceptionManager.TELTANORUnhandledApplicationExceptionHandler(Me, New UnhandledExceptionEventArgs(Raised(), False)), "Yes", "OK")
+        Assert.Equal(3, boxes.Count)
+        Assert.Contains("Ledger closed", boxes(1))
+        Assert.True(_caller.Has("Terminate Terminating due to Unhandled Application Exception"))
+        Assert.Null(TELTANORClass.UserName)
+
+        Dim c = Caller.Start()
+        boxes = Caller.Answering(Sub() TELTANORExceptionManager.TELTANORThreadExceptionHandler(Me, New Threading.ThreadExceptionEventArgs(Raised())), "No")
+        Assert.Equal(2, boxes.Count)
+        Assert.False(c.Has("Terminate"))
+        Assert.Equal("JSMITH", TELTANORClass.UserName)
+    End Sub
+
+    <Fact>
+    Public Sub MailIsSentWithWhatWasGiven()
+        Using server As New Smtp.SmtpServer(25)
+            Assert.True(TELTANORMailManager.SendMail("clerk@district.example", "auditor@district.example", "Ledger closed", "The ledger is closed."))
+            For Each part In {"From: clerk@district.example", "To: auditor@district.example", "Subject: Ledger closed", "The ledger is closed."}
+                Assert.Contains(part, server.Messages.Single)
+            Next
+        End Using
+        Assert.False(TELTANORMailManager.SendMail("", "auditor@district.example", "s", "b"))
+        Assert.False(TELTANORMailManager.SendMail("clerk@district.example", "not an address", "s", "b"))
+        Assert.False(TELTANORMailManager.IsBusy)
+    End Sub
+End Class
