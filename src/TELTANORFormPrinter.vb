@@ -284,8 +284,10 @@ Public Class TELTANORFormPrinter
         Try
             ' get the page size
             Dim marginBounds As RectangleF = _formPrinter.DefaultPageSettings.PrintableArea
+            ' Mono leaves PrintableArea empty; the page's bounds stand for it there.
+            If marginBounds.IsEmpty Then marginBounds = e.PageBounds
             ' get the printable area shrunk by 15 units on each side
-            Dim inflatedMarginBounds As RectangleF = Rectangle.Inflate(Rectangle.Truncate(_formPrinter.DefaultPageSettings.PrintableArea), -15, -15)
+            Dim inflatedMarginBounds As RectangleF = Rectangle.Inflate(Rectangle.Truncate(marginBounds), -15, -15)
             Dim fontToUse As Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
             ' The RectangleF structure defines an ordered pair of floating-point numbers that specifies the Location of the upper-left corner of a rectangle and the Width and Height of the rectangle.
             Dim xLocation As Single = marginBounds.Left
@@ -360,7 +362,7 @@ Public Class TELTANORFormPrinter
                     ' The array grows by one per printer. With no printers the result stays
                     ' Nothing, not an empty array.
                     ReDim Preserve GetInstalledPrinters(i)
-                    GetInstalledPrinters(i) = printerName
+                    GetInstalledPrinters.SetValue(printerName, i)
                     i = i + 1
                 Next
             End If

@@ -52,18 +52,18 @@ Public Class Caller
     End Function
 
     ''' <summary>
-    ''' Runs action while every message box that opens is answered with the first of the given
-    ''' buttons that it has; returns each box's title and text.
+    ''' Runs action while every message box, and the printer dialog, that opens is answered with
+    ''' the first of the given buttons that it has; returns each box's title and text.
     ''' </summary>
     Public Shared Function Answering(ByVal action As Action, ByVal ParamArray buttonTexts As String()) As List(Of String)
         Dim texts As New List(Of String)
         Dim answer = Sub(state As Object)
                          For Each f As Form In Application.OpenForms.Cast(Of Form).ToArray
-                             If f.GetType.Name.Contains("MessageBox") Then
+                             If f.GetType.Name.Contains("MessageBox") OrElse (TypeOf f Is dlgPrinters AndAlso f.Visible) Then
                                  f.BeginInvoke(Sub()
                                                    Dim b = AllControls(f).OfType(Of Button).OrderBy(Function(x) Array.IndexOf(buttonTexts, x.Text.Replace("&", ""))).FirstOrDefault(Function(x) buttonTexts.Contains(x.Text.Replace("&", "")))
                                                    If b Is Nothing OrElse texts.Count > 20 Then Return
-                                                   texts.Add(f.Text & ": " & CStr(f.GetType.GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f)))
+                                                   texts.Add(f.Text & ": " & CStr(f.GetType.GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)?.GetValue(f)))
                                                    b.PerformClick()
                                                End Sub)
                              End If

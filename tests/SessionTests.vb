@@ -105,8 +105,14 @@ Public Class SessionTests
         Dim c = Caller.Start()
         Assert.True(Caller.PumpUntil(Function() TELTANORClass.hWndfrmMain <> 0))
         Assert.False(c.Has("Terminate"))
-        TELTANORClass.TELTANORCloseQCC()
-        Assert.True(Caller.PumpUntil(Function() c.Has("Terminate Control Center Shutdown")))
+        ' With forms open, the program is told in a message box once.
+        c.MainForm.Show()
+        Dim boxes = Caller.Answering(Sub()
+                                         TELTANORClass.TELTANORCloseQCC()
+                                         Assert.True(Caller.PumpUntil(Function() c.Has("Terminate Control Center Shutdown")))
+                                     End Sub, "OK")
+        c.MainForm.Close()
+        Assert.Contains("Communication with XDS has been disrupted", boxes.Single)
         Assert.True(TELTANORClass.LostQCC)
         Assert.True(__ProgramShuttingDown)
     End Sub

@@ -1,0 +1,92 @@
+Imports System.Drawing.Printing
+
+''' <summary>
+''' Printing goes to the virtual PDF printer of CUPS (.ci/run), which writes each job to ~/PDF.
+''' </summary>
+Public Class PrintingTests
+    Inherits StartedTests
+
+    Private Shared ReadOnly PdfFolder As String = Path.Combine(Environment.GetEnvironmentVariable("HOME"), "PDF")
+
+    ''' <summary>
+    ''' Runs print and returns the PDF that the printer then writes.
+    ''' </summary>
+    Private Shared Function PrintedPdf(ByVal print As Action) As String
+        Directory.CreateDirectory(PdfFolder)
+        Dim before = Directory.GetFiles(PdfFolder)
+        print()
+        Dim pdf As String = Nothing
+        Dim until = Now.AddSeconds(30)
+        While pdf Is Nothing AndAlso Now < until
+            Threading.Thread.Sleep(200)
+            pdf = Directory.GetFiles(PdfFolder).Except(before).FirstOrDefault
+        End While
+        Threading.Thread.Sleep(500)
+        Return pdf
+    End Function
+
+    Private Shared Function Poppler(ByVal tool As String, ByVal pdf As String) As String
+        Using p = Process.Start(New ProcessStartInfo(tool, "-list """ & pdf & """") With {.UseShellExecute = False, .RedirectStandardOutput = True})
+            Return p.StandardOutput.ReadToEnd
+        End Using
+    End Function
+
+    Private Function ShownForm() As Form
+        Dim f As New Form With {.Text = "Ledger", .Width = 400, .Height = 300, .BackColor = Drawing.Color.LightBlue}
+        f.Show()
+        Caller.PumpUntil(Function() f.IsHandleCreated)
+        Return f
+    End Function
+
+    <Fact>
+    Public Sub FormIsPrintedOnTheDefaultPrinter()
+        Assert.Equal("PDF", TELTANORFormPrinter.GetDefaultPrinterName)
+        Assert.True(TELTANORFormPrinter.IsDefaultPrinterInstalled)
+        Assert.Contains("PDF", TELTANORFormPrinter.GetInstalledPrinters)
+        Assert.True(TELTANORFormPrinter.AreAnyPrintersInstalled)
+
+        Dim f = ShownForm()
+        Dim name = ""
+        Dim pdf = PrintedPdf(Sub() Assert.True(TELTANORFormPrinter.PrintForm(f, True, True, False, name)))
+        Assert.Matches("image +400 +300 ", Poppler("pdfimages", pdf))
+        pdf = PrintedPdf(Sub() Assert.True(TELTANORFormPrinter.PrintForm(f, False, False, False, name)))
+        Assert.Matches("image +" & f.ClientSize.Width & " +" & f.ClientSize.Height & " ", Poppler("pdfimages", pdf))
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub PrinterDialogChoosesOrCancels()
+        Dim f = ShownForm()
+        Dim name = ""
+        Dim pdf As String = Nothing
+        Caller.Answering(Sub() pdf = PrintedPdf(Sub() Assert.True(TELTANORFormPrinter.PrintForm(f, True, True, True, name))), "OK")
+        Assert.Equal("PDF", name)
+        Assert.NotNull(pdf)
+        name = ""
+        Caller.Answering(Sub() Assert.False(TELTANORFormPrinter.PrintForm(f, True, True, True, name)), "Cancel")
+        Assert.Equal("", name)
+        f.Close()
+
+        Directory.CreateDirectory(Path.Combine(Caller.DataRoot, "QCCUser", "JSMITH", "temp"))
+        Dim boxes = Caller.Answering(Sub() Assert.False(TELTANORFormPrinter.PrintForm(Nothing, True, True, False, name)), "OK")
+        Assert.Contains("Form to print can't be nothing", boxes.Single)
+    End Sub
+
+    <Fact>
+    Public Sub TextBoxIsPrintedPageByPage()
+        Dim text As New TextBox With {.Multiline = True, .Text = String.Join(vbCrLf, Enumerable.Range(1, 120).Select(Function(i) "Line " & i))}
+        Dim printer As New TELTANORTextBoxPrinter
+        printer.PrintTextBox(text)
+        Dim results As New List(Of Boolean)
+        Dim doc As New PrintDocument
+        AddHandler doc.PrintPage, Sub(s, e)
+                                      e.HasMorePages = printer.PrintTextBoxInternal(e.Graphics, text, doc, 72)
+                                      results.Add(e.HasMorePages)
+                                  End Sub
+        Dim pdf = PrintedPdf(Sub() doc.Print())
+        Assert.True(results.Count > 1)
+        Assert.Equal(Enumerable.Repeat(True, results.Count - 1).Concat({False}), results)
+        Assert.Equal(72, printer.LastPosition)
+        Assert.NotNull(pdf)
+    End Sub
+End Class
