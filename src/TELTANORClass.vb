@@ -23,7 +23,7 @@ Partial Public NotInheritable Class TELTANORClass
     Private Shared _ShowNewVideos As Boolean
     ''' <summary>
     ''' Set True when an XDS call fails with a server-gone error or the alive timer finds the
-    ''' XDSMessage gone. After the shared constructor, nothing here sets it back to False.
+    ''' XDSMessage gone. Only a new start (TELTANORStartup.Start) sets it back to False.
     ''' </summary>
     Private Shared _LostQCC As Boolean
     ''' <summary>
@@ -975,8 +975,8 @@ Partial Public NotInheritable Class TELTANORClass
     End Function
 
     ''' <summary>
-    ''' Only drops the reference. The shared constructor never runs again, so the getters keep
-    ''' returning Nothing or 0 from then on.
+    ''' Only drops the reference. The getters return Nothing or 0 from then on, until the library
+    ''' is started again.
     ''' </summary>
     Public Shared Sub TELTANORCloseQCC()
         Try

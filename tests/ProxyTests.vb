@@ -77,6 +77,10 @@ Public Class ProxyTests
         Assert.Same(sel, QSSXDS.XDSRequest.LastSelection("SetSelectionNet01"))
         Assert.Equal("FUNDS", QSSXDS.XDSRequest.LastSelection("MFName"))
 
+        Dim boxes = Caller.Answering(Sub() QSSXDSProxy.SetupMF("FUNDS", "F2", New Dictionary(Of String, Object) From {{"Bogus", sel}}), "OK")
+        Assert.Contains("Unknown selection parm name", boxes.Single)
+        Assert.False(QSSXDS.XDSRequest.LastSelection.IsValidKey("Bogus"))
+
         Assert.Equal(1, QSSXDSProxy.ADDMF("FUNDS", ""))
         Assert.Equal(0, QSSXDSProxy.ADDMF("NOPE", ""))
         QSSXDSProxy.GetRequestedMF()

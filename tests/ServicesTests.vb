@@ -60,7 +60,6 @@ Public Class ServicesTests
             Assert.Contains(part, report)
         Next
         Assert.Contains(report, File.ReadAllText(Path.Combine(Caller.DataRoot, "QCCUser", "JSMITH", "temp", "Exceptions.log")))
-        Assert.Equal(report, TELTANORExceptionManager.GetExceptionDetail(ex).Substring(0, 0) & report.Substring(0, 0) & report)
         Assert.False(TELTANORExceptionManager.EmailException(ex))
 
         Dim entry = TELTANORExceptionManager.TELTANORException.GenerateLogEntry(TELTANORExceptionManager.TELTANORException.FromException(ex))
@@ -69,6 +68,16 @@ Public Class ServicesTests
         Assert.Contains("||Ledger closed|", TELTANORExceptionManager.TELTANORException.GenerateLogEntry(TELTANORExceptionManager.TELTANORException.FromException(ex)))
         Assert.Null(TELTANORExceptionManager.GetFieldFromPackage("$Version"))
         Assert.Equal("Unknown", TELTANORExceptionManager.GetFieldFromPackageOld("$Version"))
+        ' The old form reads C:\TELTANOR, which Mono's IOMAP finds under the current folder.
+        Dim oldRoot = Path.Combine(Environment.CurrentDirectory, "C:")
+        Try
+            Directory.CreateDirectory(Path.Combine(oldRoot, "TELTANOR", "Updates"))
+            File.WriteAllText(Path.Combine(oldRoot, "TELTANOR", "Updates", "package.txt"), "$Version" & vbCrLf & "5.2.1" & vbCrLf & "6.0" & vbCrLf & "$ClientID" & vbCrLf & "ACME")
+            Assert.Equal("5.2.1" & vbCrLf & "6.0", TELTANORExceptionManager.GetFieldFromPackageOld("$VERSION"))
+            Assert.Equal("ACME", TELTANORExceptionManager.GetFieldFromPackage(Path.Combine(oldRoot, "TELTANOR", "Updates", "package.txt"), "$clientid"))
+        Finally
+            Directory.Delete(oldRoot, True)
+        End Try
         Assert.Equal("ab", TELTANORExceptionManager.RemoveCRLF(vbCrLf & "a" & vbCr & "b" & vbLf))
     End Sub
 
