@@ -388,7 +388,7 @@ Public Class QSSHPNET
     ''' <returns>Time Value.</returns>
     ''' <remarks></remarks>
     Public Shared Function COMPToVBTime(ByVal HPStr As String) As Date
-        COMPToVBTime = TimeFromHHMMStr(CStr(COMPToVar(HPStr, 0)))
+        COMPToVBTime = TimeFromHHMMStr(Microsoft.VisualBasic.Format(COMPToVar(HPStr, 0), "0000"))
     End Function
 
     ''' <summary>
@@ -834,7 +834,7 @@ Public Class QSSHPNET
     Public Shared Function VBTimeToCOMP(ByVal Value As Date) As String
         Dim timeAsCOMPStr As String
 
-        timeAsCOMPStr = Microsoft.VisualBasic.Format(Value.Hour, "##") & Microsoft.VisualBasic.Format(Value.Minute, "##") & Microsoft.VisualBasic.Format(Value.Second, "##")
+        timeAsCOMPStr = Microsoft.VisualBasic.Format(Value.Hour, "00") & Microsoft.VisualBasic.Format(Value.Minute, "00") & Microsoft.VisualBasic.Format(Value.Second, "00")
         ' Eight digits select the 4-byte Integer branch of VarToCOMP.
         Return VarToCOMP(timeAsCOMPStr, 8, 0)
     End Function
@@ -844,10 +844,6 @@ Public Class QSSHPNET
     'Copy Memory Definitions
 
 
-    Private Declare Sub CopyMemory Lib "kernel32" Alias "RtlMoveMemory" (ByVal Destination As String, ByRef Source As Short, ByVal NumBytes As Integer)
-    Private Declare Sub CopyMemory Lib "kernel32" Alias "RtlMoveMemory" (ByVal Destination As String, ByRef Source As Integer, ByVal NumBytes As Integer)
-    Private Declare Sub CopyMemory Lib "kernel32" Alias "RtlMoveMemory" (ByVal Destination As String, ByRef Source As Long, ByVal NumBytes As Integer)
-    Private Declare Sub CopyMemory Lib "kernel32" Alias "RtlMoveMemory" (ByVal Destination As String, ByRef Source As Double, ByVal NumBytes As Integer)
 #End Region
 
 #Region "VB based declaratiosn"
@@ -1267,9 +1263,9 @@ PROC_ERR:
             End If
             Dim yearBase As Integer
             If CInt(Mid(YMDStr, 1, 2)) < 50 Then
-                yearBase = Year(Now)
+                yearBase = 2000
             Else
-                yearBase = Year(Now) - 1
+                yearBase = 1900
             End If
             Return DateSerial(yearBase + CInt(Mid(YMDStr, 1, 2)), CInt(Mid(YMDStr, 3, 2)), CInt(Mid(YMDStr, 5, 2)))
         End If

@@ -70,7 +70,7 @@ Partial Public NotInheritable Class QSSXDSProxy
     Private Shared _UserID As String
     Private Shared _AppID As String
     Private Shared _ModID As String
-    Private Shared _QCCInstanceID As Integer
+    Friend Shared _QCCInstanceID As Integer
     Private Shared _disposedValue As Boolean ' To detect redundant calls
 
     Public Shared ReadOnly Property QCCInstanceID As Integer
@@ -1168,8 +1168,7 @@ LoadCtlFromMFError:
         ' above still reach the caller.
         For Each Returned256 In MessageOut
             Dim key As String = Returned256.Program
-            Dim obj As IMasterfileRetriever = aNewUSERSSEC256Object.StringToObject(Returned256.AsString(DataFormatString), DataFormatString)
-            USERSECRequestAllList.Add(key, obj)
+            USERSECRequestAllList.Add(key, aNewUSERSSEC256Object.StringToObject(Returned256.AsString(DataFormatString), DataFormatString))
         Next
 
         MessageOut = Nothing

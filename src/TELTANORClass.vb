@@ -233,11 +233,10 @@ Partial Public NotInheritable Class TELTANORClass
     End Enum
     ''' <summary>
     ''' Must keep the same count (35) and order as HelpManualsNET, whose last value is 34. Matching
-    ''' is case-sensitive. Every entry is lowercase except "SystemSecurity", which only matches in
-    ''' exactly that casing.
+    ''' is case-sensitive. Every entry is lowercase, as HelpFindKey gives the manual back.
     ''' </summary>
     Private Shared HelpManualsArray() As String = {"privilegedaccess", "guiprogress", "controlcenter",
-                                                  "mtus", "SystemSecurity", "packagemanager", "printingreports",
+                                                  "mtus", "systemsecurity", "packagemanager", "printingreports",
                                                   "yearsecurity", "abt", "abttran", "apyvendor", "apypurch", "advbudfinrep",
                                                   "benman", "buddevtrain", "corefin", "finrepnewuser",
                                                   "finsysimpguide", "fixedassets", "buddevstart", "hrrepjobselector", "hrcodemaint", "hrintro", "invbillman", "qccsetup",
@@ -406,7 +405,7 @@ Partial Public NotInheritable Class TELTANORClass
         strKeyType_mt_mf_po_us_rp_rx = LCase(Trim(strKeyType_mt_mf_po_us_rp_rx))
         strKeyFull = LCase(Trim(strKeyFull))
 
-        If Len(strKey) < 0 Then
+        If Len(strKey) < 1 Then
             MsgBox("strKey must be specified", MsgBoxStyle.Critical, "HelpFindKey")
             Exit Sub
         End If

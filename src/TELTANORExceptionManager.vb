@@ -67,7 +67,7 @@ Public Class TELTANORExceptionManager
         While Not tsPGTextStream.AtEndOfStream
             strPGRecord = tsPGTextStream.ReadLine
             If bFoundField Then
-                If strPGRecord.Substring(0, 1) = "$" Then Exit While
+                If Left(strPGRecord, 1) = "$" Then Exit While
                 If Len(RTrim(RemoveCRLF(strPGRecord))) Then
                     If Len(RTrim(strTemp)) Then strTemp = strTemp & vbCrLf
                     strTemp = strTemp & RemoveCRLF(strPGRecord)
@@ -342,6 +342,7 @@ Public Class TELTANORExceptionManager
             If res.StatusCode = HttpStatusCode.OK Then
                 result = True
             End If
+            res.Close()
         Catch ex_access As Exception
         End Try
         _IsBusy = False

@@ -284,8 +284,14 @@ Public Class TELTANORFormPrinter
         Try
             ' get the page size
             Dim marginBounds As RectangleF = _formPrinter.DefaultPageSettings.PrintableArea
-            ' Mono leaves PrintableArea empty; the page's bounds stand for it there.
-            If marginBounds.IsEmpty Then marginBounds = e.PageBounds
+            ' Mono leaves PrintableArea empty; the page's bounds stand for it there. libgdiplus
+            ' places text in points whatever the page unit, so the page is drawn in points scaled
+            ' from hundredths of an inch, which keeps the footer on the page.
+            If marginBounds.IsEmpty Then
+                marginBounds = e.PageBounds
+                e.Graphics.PageUnit = GraphicsUnit.Point
+                e.Graphics.ScaleTransform(0.72F, 0.72F)
+            End If
             ' get the printable area shrunk by 15 units on each side
             Dim inflatedMarginBounds As RectangleF = Rectangle.Inflate(Rectangle.Truncate(marginBounds), -15, -15)
             Dim fontToUse As Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))

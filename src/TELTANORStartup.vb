@@ -25,6 +25,7 @@ Public NotInheritable Class TELTANORStartup
         TELTANORClass.RegisterMainForm(mainForm)
         TELTANORClass.OpenSession(My.Settings.XDSAliveInterval)
         QSSXDSProxy._XDSRequest = New QSSXDS.XDSRequest
+        QSSXDSProxy._QCCInstanceID = QSSXDSProxy.GetQCCInstanceIDfromCaller()
         __frmStatus.Add_Status(LogType.LOG_NORM, "TELTANORStartup: session " & TELTANORClass.SessionID & " started")
     End Sub
 

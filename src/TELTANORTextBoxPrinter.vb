@@ -6,9 +6,23 @@ Public Class TELTANORTextBoxPrinter
     Private _lastIndex As Integer = 0
     Private _lastPosition As Integer = 0
     Private _printMargin As Integer = 1
+    Private WithEvents _printDocument As New PrintDocument
 
+    ''' <summary>
+    ''' Prints the box on the default printer, as many pages as its text takes.
+    ''' </summary>
     Public Sub PrintTextBox(ByVal theTextBox As TextBox)
         _textBoxToPrint = theTextBox
+        _printDocument.Print()
+    End Sub
+
+    ''' <summary>
+    ''' Draws in points at a resolution of 72: text drawn in layout rectangles at the page unit
+    ''' Display is lost after the first lines under libgdiplus.
+    ''' </summary>
+    Private Sub _printDocument_PrintPage(ByVal sender As Object, ByVal e As PrintPageEventArgs) Handles _printDocument.PrintPage
+        e.Graphics.PageUnit = GraphicsUnit.Point
+        e.HasMorePages = PrintTextBoxInternal(e.Graphics, _textBoxToPrint, _printDocument, 72)
     End Sub
 
     ''' <summary>

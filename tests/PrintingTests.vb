@@ -1,5 +1,3 @@
-Imports System.Drawing.Printing
-
 ''' <summary>
 ''' Printing goes to the virtual PDF printer of CUPS (.ci/run), which writes each job to ~/PDF.
 ''' </summary>
@@ -9,7 +7,7 @@ Public Class PrintingTests
     Private Shared ReadOnly PdfFolder As String = Path.Combine(Environment.GetEnvironmentVariable("HOME"), "PDF")
 
     ''' <summary>
-    ''' Runs print and returns the PDF that the printer then writes.
+    ''' Runs print and returns the PDF that the printer then writes, once its job is done.
     ''' </summary>
     Private Shared Function PrintedPdf(ByVal print As Action) As String
         Directory.CreateDirectory(PdfFolder)
@@ -17,18 +15,25 @@ Public Class PrintingTests
         print()
         Dim pdf As String = Nothing
         Dim until = Now.AddSeconds(30)
-        While pdf Is Nothing AndAlso Now < until
+        While (pdf Is Nothing OrElse Run("lpstat", "-o") <> "") AndAlso Now < until
             Threading.Thread.Sleep(200)
             pdf = Directory.GetFiles(PdfFolder).Except(before).FirstOrDefault
         End While
-        Threading.Thread.Sleep(500)
         Return pdf
     End Function
 
-    Private Shared Function Poppler(ByVal tool As String, ByVal pdf As String) As String
-        Using p = Process.Start(New ProcessStartInfo(tool, "-list """ & pdf & """") With {.UseShellExecute = False, .RedirectStandardOutput = True})
+    Private Shared Function Run(ByVal tool As String, ByVal arguments As String) As String
+        Using p = Process.Start(New ProcessStartInfo(tool, arguments) With {.UseShellExecute = False, .RedirectStandardOutput = True})
             Return p.StandardOutput.ReadToEnd
         End Using
+    End Function
+
+    Private Shared Function Poppler(ByVal tool As String, ByVal pdf As String) As String
+        Return Run(tool, "-list """ & pdf & """")
+    End Function
+
+    Private Shared Function PdfText(ByVal pdf As String) As String
+        Return Run("pdftotext", "-layout """ & pdf & """ -")
     End Function
 
     Private Function ShownForm() As Form
@@ -49,8 +54,10 @@ Public Class PrintingTests
         Dim name = ""
         Dim pdf = PrintedPdf(Sub() Assert.True(TELTANORFormPrinter.PrintForm(f, True, True, False, name)))
         Assert.Matches("image +400 +300 ", Poppler("pdfimages", pdf))
+        Assert.Matches("GUser:JSMITH YR:24 SI:5 Di:12 SUser:JSMITH.TELTANOR CVer:", PdfText(pdf))
         pdf = PrintedPdf(Sub() Assert.True(TELTANORFormPrinter.PrintForm(f, False, False, False, name)))
         Assert.Matches("image +" & f.ClientSize.Width & " +" & f.ClientSize.Height & " ", Poppler("pdfimages", pdf))
+        Assert.DoesNotContain("GUser:", PdfText(pdf))
         f.Close()
     End Sub
 
@@ -74,19 +81,11 @@ Public Class PrintingTests
 
     <Fact>
     Public Sub TextBoxIsPrintedPageByPage()
-        Dim text As New TextBox With {.Multiline = True, .Text = String.Join(vbCrLf, Enumerable.Range(1, 120).Select(Function(i) "Line " & i))}
-        Dim printer As New TELTANORTextBoxPrinter
-        printer.PrintTextBox(text)
-        Dim results As New List(Of Boolean)
-        Dim doc As New PrintDocument
-        AddHandler doc.PrintPage, Sub(s, e)
-                                      e.HasMorePages = printer.PrintTextBoxInternal(e.Graphics, text, doc, 72)
-                                      results.Add(e.HasMorePages)
-                                  End Sub
-        Dim pdf = PrintedPdf(Sub() doc.Print())
-        Assert.True(results.Count > 1)
-        Assert.Equal(Enumerable.Repeat(True, results.Count - 1).Concat({False}), results)
-        Assert.Equal(72, printer.LastPosition)
-        Assert.NotNull(pdf)
+        Dim lines = Enumerable.Range(1, 150).Select(Function(i) "Line " & i).ToArray
+        Dim text As New TextBox With {.Multiline = True, .Text = String.Join(vbCrLf, lines)}
+        Dim pdf = PrintedPdf(Sub() Call New TELTANORTextBoxPrinter().PrintTextBox(text))
+        Dim pages = PdfText(pdf).Split(vbFormFeed)
+        Assert.True(pages.Count(Function(p) p.Trim <> "") > 1)
+        Assert.Equal(lines, pages.SelectMany(Function(p) p.Split({vbLf}, StringSplitOptions.RemoveEmptyEntries)).Select(Function(l) l.Trim).Where(Function(l) l <> ""))
     End Sub
 End Class

@@ -146,14 +146,20 @@ Public Class ProxyTests
         Assert.Equal({"ARS010", "ARS020"}, strings.Keys)
         Assert.Equal("ARS020  R2 YNYN", strings("ARS020").TrimEnd)
         Assert.Contains("CMD=UsersecRequestAll|REFRESH=True", QSSXDS.XDSMessage.Received)
+        ' The record that the caller's retriever refuses is left out.
         Dim objects = QSSXDSProxy.USERSECRequestAll(New FlagsRecord, "QDBI")
+        Assert.Equal({"ARS010"}, objects.Keys)
         Assert.Equal("W1 YYYYN", CType(objects("ARS010"), FlagsRecord).Flags)
     End Sub
 
+    ''' <summary>
+    ''' A caller's record of the flags; it refuses read-only ones.
+    ''' </summary>
     Private Class FlagsRecord
         Implements IMasterfileRetriever
         Public Flags As String
         Public Function StringToObject(str As String, DataFormatString As String) As IMasterfileRetriever Implements IMasterfileRetriever.StringToObject
+            If str.Substring(8, 1) = "R" Then Throw New FormatException("Read-only flags")
             Return New FlagsRecord With {.Flags = str.Substring(8).TrimEnd}
         End Function
         Public Function ObjectToString(obj As IMasterfileRetriever, DataFormatString As String) As String Implements IMasterfileRetriever.ObjectToString

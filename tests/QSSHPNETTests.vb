@@ -1,21 +1,27 @@
 Imports LorroZo.ConstantsAndStructures.TELTANOREnumerations
 
 ''' <summary>
-''' Record fields written and read back as a caller does. COMP values keep every byte below
-''' &amp;H80, the only bytes RtlMoveMemory passes under Mono (README).
+''' Record fields written and read back as a caller does.
 ''' </summary>
 Public Class QSSHPNETTests
+    ''' <summary>
+    ''' The bytes of a binary field, one a character.
+    ''' </summary>
+    Private Shared Function Bytes(ByVal field As String) As Integer()
+        Return field.Select(Function(c) Asc(c)).ToArray
+    End Function
+
     <Fact>
     Public Sub CompFieldsOfTwoFourAndEightBytesRoundTrip()
-        Dim s2 = QSSHPNET.VarToCOMP(38.55, 2, 2)
-        Dim s4 = QSSHPNET.VarToCOMP(169090.6, 7, 2)
-        Dim s8 = QSSHPNET.VarToCOMP(43287193.65, 9, 2)
-        Assert.Equal(New Integer() {15, 15}, s2.Select(Function(c) AscW(c)).ToArray)
-        Assert.Equal(4, s4.Length)
-        Assert.Equal(8, s8.Length)
-        Assert.Equal(38.55, CDbl(QSSHPNET.COMPToVar(s2, 2)), 6)
-        Assert.Equal(169090.6, CDbl(QSSHPNET.COMPToVar(s4, 2)), 6)
-        Assert.Equal(43287193.65, CDbl(QSSHPNET.COMPToVar(s8, 2)), 6)
+        Dim s2 = QSSHPNET.VarToCOMP(200, 4, 0)
+        Dim s4 = QSSHPNET.VarToCOMP(10, 3, 2)
+        Dim s8 = QSSHPNET.VarToCOMP(-1234.56, 9, 2)
+        Assert.Equal({&H0, &HC8}, Bytes(s2))
+        Assert.Equal({&H0, &H0, &H3, &HE8}, Bytes(s4))
+        Assert.Equal({&HFF, &HFF, &HFF, &HFF, &HFF, &HFE, &H1D, &HC0}, Bytes(s8))
+        Assert.Equal(200.0, CDbl(QSSHPNET.COMPToVar(s2, 0)), 6)
+        Assert.Equal(10.0, CDbl(QSSHPNET.COMPToVar(s4, 2)), 6)
+        Assert.Equal(-1234.56, CDbl(QSSHPNET.COMPToVar(s8, 2)), 6)
         ' Ten digits in all, or a field of another length, has no COMP form.
         Assert.Null(QSSHPNET.VarToCOMP(1, 8, 2))
         Assert.Null(QSSHPNET.COMPToVar("abc", 0))
@@ -59,9 +65,13 @@ Public Class QSSHPNETTests
         Assert.Equal("240115", QSSHPNET.VBDateToHPStr(#1/15/2024#, 6))
         Assert.Null(QSSHPNET.VBDateToHPStr(#1/15/2024#, 7))
         Assert.Equal(#1/15/2024#, QSSHPNET.HPStrToVBDate("20240115"))
+        Assert.Equal(#1/5/2012#, QSSHPNET.HPStrToVBDate("120105"))
+        Assert.Equal(#1/5/1999#, QSSHPNET.HPStrToVBDate("990105"))
         Assert.Equal(Date.MinValue, QSSHPNET.HPStrToVBDate("00000000"))
         Assert.Equal("0930", QSSHPNET.VBTimeToHPUnsignedNum(#9:30:00 AM#))
         Assert.Equal(New TimeSpan(9, 30, 0), QSSHPNET.HPUnsignedNumToVBTime("0930").TimeOfDay)
+        Assert.Equal({&H0, &H2, &H23, &H4E}, Bytes(QSSHPNET.VBTimeToCOMP(#2:01:10 PM#)))
+        Assert.Equal(New TimeSpan(1, 7, 0), QSSHPNET.COMPToVBTime(QSSHPNET.VarToCOMP(107, 4, 0)).TimeOfDay)
     End Sub
 
     <Fact>

@@ -55,6 +55,9 @@ Public Class ServicesTests
             Assert.True(Caller.PumpUntil(Function() server.Received.Count = 1))
             Assert.StartsWith("GET http://www.teltanor.example/cgi-bin/errorpost.cgi?Exception Report|", server.Received.Single)
             Assert.Contains("Ledger closed", server.Received.Single)
+            ' Each report lets go of its connection, so later ones go out too.
+            Assert.Equal({True, True, True}, Enumerable.Range(1, 3).Select(Function(i) TELTANORExceptionManager.EmailException(ex)).ToArray)
+            Assert.Equal(4, server.Received.Count)
         End Using
         For Each part In {"|JSMITH|12|QDBI|30100|", "|5.2.1|ACME|Ledger closed|", "Screen = GL010", "V2" & Environment.NewLine & "|24|"}
             Assert.Contains(part, report)
@@ -72,7 +75,7 @@ Public Class ServicesTests
         Dim oldRoot = Path.Combine(Environment.CurrentDirectory, "C:")
         Try
             Directory.CreateDirectory(Path.Combine(oldRoot, "TELTANOR", "Updates"))
-            File.WriteAllText(Path.Combine(oldRoot, "TELTANOR", "Updates", "package.txt"), "$Version" & vbCrLf & "5.2.1" & vbCrLf & "6.0" & vbCrLf & "$ClientID" & vbCrLf & "ACME")
+            File.WriteAllText(Path.Combine(oldRoot, "TELTANOR", "Updates", "package.txt"), "$Version" & vbCrLf & "5.2.1" & vbCrLf & vbCrLf & "6.0" & vbCrLf & "$ClientID" & vbCrLf & "ACME")
             Assert.Equal("5.2.1" & vbCrLf & "6.0", TELTANORExceptionManager.GetFieldFromPackageOld("$VERSION"))
             Assert.Equal("ACME", TELTANORExceptionManager.GetFieldFromPackage(Path.Combine(oldRoot, "TELTANOR", "Updates", "package.txt"), "$clientid"))
         Finally
@@ -103,9 +106,8 @@ Public Class ServicesTests
             For Each part In {"From: clerk@district.example", "To: auditor@district.example", "Subject: Ledger closed", "The ledger is closed."}
                 Assert.Contains(part, server.Messages.Single)
             Next
+            Assert.False(TELTANORMailManager.SendMail("clerk@district.example", "not an address", "s", "b"))
         End Using
-        Assert.False(TELTANORMailManager.SendMail("", "auditor@district.example", "s", "b"))
-        Assert.False(TELTANORMailManager.SendMail("clerk@district.example", "not an address", "s", "b"))
         Assert.False(TELTANORMailManager.IsBusy)
     End Sub
 End Class

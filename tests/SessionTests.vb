@@ -14,6 +14,7 @@ Public Class SessionTests
         Caller.Start("SID=A1B2C3, MODE=TEST")
         Assert.True(TELTANORClass.QSSQCCSession())
         Assert.Equal("A1B2C3", TELTANORClass.CMDSessionID)
+        Assert.Equal(3, QSSXDSProxy.QCCInstanceID)
         Assert.Equal({"JSMITH", "12", "24", "005", "localhost", "30100", "20260105", "081500"},
                      {TELTANORClass.UserName, TELTANORClass.UserDiNo, TELTANORClass.UserYear, TELTANORClass.UserSite, TELTANORClass.Server, TELTANORClass.Port, TELTANORClass.ServerDate, TELTANORClass.ServerTime})
         Assert.Equal("127.0.0.1", TELTANORClass.GetServerIPFromModuleName("fin", "GL"))
@@ -66,17 +67,19 @@ Public Class SessionTests
         TELTANORClass.HELPMakeRequest("open|corefin")
         Assert.Equal({"HelpAddRequest open|corefin|GL010|mt", "HelpAddRequest open|hrintro|EMP|mf", "CMD=HELPADD|HELPPARMS=open|corefin"}, QSSXDS.XDSMessage.Received)
 
+        Dim manual = "", key = " ", keyType = "MT", full = ""
         Dim boxes = Caller.Answering(Sub()
                                          TELTANORClass.HelpAddRequest("close", "", "", "")
                                          TELTANORClass.HelpAddRequest("open", "corefin", "GL010", "zz")
-                                         TELTANORClass.HelpAddRequest(HelpMode.Unspecified, HelpManuals.CoreFin, "", HelpKeyType.Unspecified)
+                                         TELTANORClass.HelpFindKey(manual, key, keyType, full)
                                      End Sub, "OK")
         Assert.Equal(3, boxes.Count)
         Assert.Contains("strCommand must be", boxes(0))
         Assert.Contains("Key Type must be", boxes(1))
+        Assert.Contains("strKey must be specified", boxes(2))
         Assert.Equal(3, QSSXDS.XDSMessage.Received.Count)
 
-        Dim manual = "", key = " GL010 ", keyType = "MT", full = ""
+        key = " GL010 "
         TELTANORClass.HelpFindKey(manual, key, keyType, full)
         Assert.Equal({"corefin", "GL010", "mt", "corefin/mt/GL010"}, {manual, key, keyType, full})
         Dim m = HelpManuals.Unspecified, kt = HelpKeyType.Unspecified
@@ -84,6 +87,11 @@ Public Class SessionTests
         Assert.Equal(HelpManuals.HRIntro, m)
         Assert.Equal(HelpKeyType.MasterFile, kt)
         Assert.Equal("hrintro/mf/EMP", full)
+        m = HelpManuals.SystemSecurity
+        kt = HelpKeyType.Unspecified
+        TELTANORClass.HelpFindKey(m, "SEC1", kt, full)
+        Assert.Equal(HelpManuals.SystemSecurity, m)
+        Assert.Equal("systemsecurity/us/SEC1", full)
     End Sub
 
     <Fact>
@@ -94,8 +102,8 @@ Public Class SessionTests
         Assert.Equal("", TELTANORClass.HelpDialogModeEnumToString(HelpMode.Unspecified))
         Assert.Equal(HelpKeyType.ReportExample, TELTANORClass.HelpKeyTypeEnumFromString("rx"))
         Assert.Equal("po", TELTANORClass.HelpKeyTypeEnumToString(HelpKeyType.ProgramOption))
-        Assert.Equal(HelpManuals.SystemSecurity, TELTANORClass.HelpManualsEnumFromString("SystemSecurity"))
-        Assert.Equal(HelpManuals.Unspecified, TELTANORClass.HelpManualsEnumFromString("systemsecurity"))
+        Assert.Equal(HelpManuals.SystemSecurity, TELTANORClass.HelpManualsEnumFromString("systemsecurity"))
+        Assert.Equal(HelpManuals.Unspecified, TELTANORClass.HelpManualsEnumFromString("SystemSecurity"))
         Assert.Equal("oasissubstituteteachertracking", TELTANORClass.HelpManualsEnumToString(HelpManuals.OASISSubstituteTeacherTracking))
         Assert.Equal("", TELTANORClass.HelpManualsEnumToString(CType(35, HelpManuals)))
     End Sub

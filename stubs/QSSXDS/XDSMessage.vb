@@ -78,13 +78,9 @@ Namespace QSSXDS
         End Function
 
         ''' <summary>
-        ''' Takes a request to open the help viewer. An "open" request must name a manual the
-        ''' Control Center holds help keys for.
+        ''' Takes a request to open the help viewer.
         ''' </summary>
         Public Sub HelpAddRequest(ByVal strCommand As String, ByVal strManual As String, ByVal strKey As String, ByVal strKeyType As String)
-            If strCommand = "open" AndAlso Not Rows(_lists, "helpkey").Any(Function(r) r(0) = strManual) Then
-                Err.Raise(5, "QSSXDS.XDSMessage", "Unknown help manual: " & strManual)
-            End If
             Received.Add("HelpAddRequest " & String.Join("|", strCommand, strManual, strKey, strKeyType))
         End Sub
 

@@ -1,18 +1,16 @@
+' Stand-in for the Windows scripting runtime (COM, not to be had here): reading a text file.
 Namespace Scripting
     Public Enum IOMode
         ForReading = 1
-        ForWriting = 2
-        ForAppending = 8
     End Enum
 
     ''' <summary>
-    ''' Stand-in for the Windows scripting runtime's FileSystemObject (COM, not to be had here),
-    ''' with what is used: opening a text file.
+    ''' Stand-in for the scripting runtime's FileSystemObject, with what is used: opening a text
+    ''' file to read.
     ''' </summary>
     Public Class FileSystemObject
         Public Function OpenTextFile(ByVal FileName As String, Optional ByVal IOMode As IOMode = IOMode.ForReading, Optional ByVal Create As Boolean = False) As TextStream
-            If IOMode = IOMode.ForReading Then Return New TextStream(New StreamReader(FileName))
-            Throw New NotSupportedException("Only reading is stood in for.")
+            Return New TextStream(New StreamReader(FileName))
         End Function
     End Class
 
