@@ -456,6 +456,9 @@ Public Function SaveBulkTags(Optional ByVal InSystem As String = "UTL", _
 	Try
 		QSSXDSProxy.ProcessPresetRequest(_Preset_rec, nvpTags, nvpParms)
 	Catch ex As Exception
+		' The tags were not saved.
+		bSaveBulkTagsActive = False
+		Return False
 	End Try
 	bSaveBulkTagsActive = False
 	Return True
@@ -515,6 +518,9 @@ Public Function GetBulkTags(Optional ByVal InSystem As String = "UTL", _
 	Try
 		QSSXDSProxy.ProcessPresetRequest(_Preset_rec, nvpTags, nvpParms)
 	Catch ex As Exception
+		' The tags could not be read, which is not the same as a preset with none.
+		bGetBulkTagsActive = False
+		Return False
 	End Try
 	Try
 		For Each kvp As KeyValuePair(Of String, String) In nvpParms

@@ -297,8 +297,8 @@ Public Class QSSHPNET
         Dim DigitsTotal As Integer = DigitsLeft + DigitsRight
 
         ' The field width follows the digit count. 1 to 4 digits use a 2-byte Short, 5 to 9 a
-        ' 4-byte Integer, and more than 10 an 8-byte Long. A total of exactly 10, or below 1,
-        ' falls to the Else branch and returns Nothing.
+        ' 4-byte Integer, and 10 or more an 8-byte Long. A total below 1 falls to the Else branch
+        ' and returns Nothing.
         If DigitsTotal >= 1 And DigitsTotal <= 4 Then
             ' Scaling removes the decimal point: 12.34 with DigitsRight 2 becomes 1234. CShort
             ' rounds to the nearest whole number and throws an OverflowException outside -32768 to
@@ -310,7 +310,7 @@ Public Class QSSHPNET
         ElseIf DigitsTotal >= 5 And DigitsTotal <= 9 Then
             extCOMP = MKL(CInt(Val(Value) * (10 ^ DigitsRight)))
             tmpstr = StrReverse(extCOMP)
-        ElseIf DigitsTotal > 10 Then
+        ElseIf DigitsTotal >= 10 Then
             extCOMP = MKLng(CLng(Val(Value) * (10 ^ DigitsRight)))
             tmpstr = StrReverse(extCOMP)
         Else

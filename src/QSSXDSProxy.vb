@@ -219,7 +219,8 @@ Partial Public NotInheritable Class QSSXDSProxy
             TELTANORGlobal.__ClientServerStatusCallBack.NotifyClient(GetType(QSSXDSProxy), "GetRequestedSettings sent to XDS")
 
         Catch ex As Exception
-
+            ' No entry will arrive, so pollers stop waiting and lookups fall back to their defaults.
+            TELTANORGlobal.__DoneGettingSettings = True
         End Try
     End Sub
 
@@ -449,7 +450,8 @@ Partial Public NotInheritable Class QSSXDSProxy
                         section = _SettingsEntry(lngCount).Section AndAlso _
                             Key = _SettingsEntry(lngCount).Key Then
                 TELTANORGlobal.__frmStatus.Add_Status(6, "Done strSettingValue   value:" & _SettingsEntry(lngCount).Value)
-                TELTANORGlobal.__ClientServerStatusCallBack.NotifyClient(GetType(QSSXDSProxy), "Done strSettingValue  using default  value:" & _SettingsEntry(lngCount).Value)
+                If TELTANORGlobal.__ClientServerStatusCallBack IsNot Nothing Then _
+                        TELTANORGlobal.__ClientServerStatusCallBack.NotifyClient(GetType(QSSXDSProxy), "Done strSettingValue   value:" & _SettingsEntry(lngCount).Value)
                 Return _SettingsEntry(lngCount).Value
             End If
         Next lngCount
@@ -1043,11 +1045,8 @@ LoadCtlFromMFError:
     Public Shared Sub ResetGlobalSecurityAccessFlag(ByVal strApp As String,
                                                     ByVal strModule As String
                                                    )
-        ' Only ever sets GlobalWriteAccess to True; a result other than "W" leaves the earlier
-        ' value.
-        If SecurityRetrieveAccessFlag(strApp, strModule, "N/A", True) = "W" Then
-            TELTANORGlobal.GlobalWriteAccess = True
-        End If
+        ' GlobalWriteAccess follows the module: True for "W", False for any other result.
+        TELTANORGlobal.GlobalWriteAccess = (SecurityRetrieveAccessFlag(strApp, strModule, "N/A", True) = "W")
     End Sub
 
     Public Shared Sub SecurityRequestForModule(ByVal strApp As String,
@@ -1381,45 +1380,49 @@ LoadCtlFromMFError:
         hFileNumOut = FreeFile()
 
         FileOpen(hFileNumOut, strFileName, OpenMode.Binary, OpenAccess.Write, OpenShare.Default, -1)
-        ' The first two 8-character slices of the header are the two key strings for every chunk;
-        ' the reader takes the same slices.
-        strHeaderOut = Left(strHeaderin, 8)
+        ' The file is closed even when encryption fails, so it is not left locked.
+        Try
+            ' The first two 8-character slices of the header are the two key strings for every chunk;
+            ' the reader takes the same slices.
+            strHeaderOut = Left(strHeaderin, 8)
 
-        strKey1 = Mid(strHeaderin, 9, 8)
-        strBuffOut = ""
-        'can only encrypt up to 8000 bytes at a time
-        If Len(strStringIn) > 8000 Then
-            ' Longer input is cut into 8000-character chunks that are encrypted one by one.
-            ' strBuffIn is pre-filled by Space, so the last chunk is padded with spaces to 8000.
-            ' The true length is written to the file so the reader can drop the padding.
-            longcounter = CLng(Len(strStringIn) / 8000)
-            intCounter = Len(strStringIn) Mod 8000
-            If intCounter > 0 Then
-                longcounter = longcounter + 1
+            strKey1 = Mid(strHeaderin, 9, 8)
+            strBuffOut = ""
+            'can only encrypt up to 8000 bytes at a time
+            If Len(strStringIn) > 8000 Then
+                ' Longer input is cut into 8000-character chunks that are encrypted one by one.
+                ' strBuffIn is pre-filled by Space, so the last chunk is padded with spaces to 8000.
+                ' The true length is written to the file so the reader can drop the padding.
+                longcounter = CLng(Len(strStringIn) / 8000)
+                intCounter = Len(strStringIn) Mod 8000
+                If intCounter > 0 Then
+                    longcounter = longcounter + 1
+                End If
+                intCounter = 1
+                ' The To bound is evaluated once before the loop starts, so reusing longcounter as the
+                ' loop variable still runs the computed number of passes.
+                For longcounter = 0 To longcounter - 1
+                    strBuffIn = Space(8000)
+                    Mid$(strBuffIn, 1, 8000) = Mid(strStringIn, intCounter, 8000)
+                    strStringOut = strStringOut & (DoTELTANOREncryption(strBuffIn, strHeaderOut, strKey1))
+                    intCounter = intCounter + 8000
+                Next longcounter
+            Else
+                'otherwise just copy
+                strStringOut = DoTELTANOREncryption(strStringIn, strHeaderOut, strKey1)
             End If
-            intCounter = 1
-            ' The To bound is evaluated once before the loop starts, so reusing longcounter as the
-            ' loop variable still runs the computed number of passes.
-            For longcounter = 0 To longcounter - 1
-                strBuffIn = Space(8000)
-                Mid$(strBuffIn, 1, 8000) = Mid(strStringIn, intCounter, 8000)
-                strStringOut = strStringOut & (DoTELTANOREncryption(strBuffIn, strHeaderOut, strKey1))
-                intCounter = intCounter + 8000
-            Next longcounter
-        Else
-            'otherwise just copy
-            strStringOut = DoTELTANOREncryption(strStringIn, strHeaderOut, strKey1)
-        End If
 
-        ' Example of the layout: a 52-character header with 8000 characters of data gives the
-        ' header, "000000008000", "000000008012" and 8012 encrypted characters, 8088 characters in
-        ' all.
-        strLine = strHeaderin & Format(Len(strStringIn), "000000000000") _
-                  & Format(Len(strStringOut), "000000000000") _
-                  & strStringOut
+            ' Example of the layout: a 52-character header with 8000 characters of data gives the
+            ' header, "000000008000", "000000008012" and 8012 encrypted characters, 8088 characters in
+            ' all.
+            strLine = strHeaderin & Format(Len(strStringIn), "000000000000") _
+                      & Format(Len(strStringOut), "000000000000") _
+                      & strStringOut
 
-        FilePut(hFileNumOut, strLine, 1)
-        FileClose(hFileNumOut)
+            FilePut(hFileNumOut, strLine, 1)
+        Finally
+            FileClose(hFileNumOut)
+        End Try
 
     End Sub
 
@@ -1563,9 +1566,9 @@ LoadCtlFromMFError:
         strEN_KeyString2 = strKey2
 
         strBuff = strBuffin
+        ' Rounded up to a multiple of 8, the length DoTELTANORDecryption reads back.
         intLen = CInt(Int((Len(strBuff) + 7) / 8)) * 8
 
-        intLen = Len(strBuffin)
         longlennotencrypted = Len(strBuff)
         strPTR = Space(intLen)
         Mid$(strPTR, 1, Len(strBuff)) = Mid(strBuff, 1, Len(strBuff))
@@ -1803,8 +1806,8 @@ LoadCtlFromMFError:
             TELTANORGlobal.__ClientServerStatusCallBack.NotifyClient(GetType(QSSXDSProxy), "ReturnMFAsCollection - Problem setting extract paramaters" & ex.StackTrace)
 
             MsgBox("ReturnMFAsObjectDictionary - Error trying to create object dictionary - probably an invalid field name." & vbNewLine _
-            & "Record:" & slice.FullName & "  Fieldname1:" & v.strFieldName1 & "  Fieldname2:" & v.strFieldName2 & "  Fieldname3:" & v.strFieldName3 & "  Fieldname4:" & v.strFieldName4 & vbNewLine _
-            & "Error Msg:" & ex.InnerException.ToString(), MsgBoxStyle.Critical, "ReturnMFAsObjectDictionary - Error")
+            & "Record:" & slice?.FullName & "  Fieldname1:" & v.strFieldName1 & "  Fieldname2:" & v.strFieldName2 & "  Fieldname3:" & v.strFieldName3 & "  Fieldname4:" & v.strFieldName4 & vbNewLine _
+            & "Error Msg:" & If(ex.InnerException, ex).ToString(), MsgBoxStyle.Critical, "ReturnMFAsObjectDictionary - Error")
             sw.Stop()
             Return Nothing
         End Try
@@ -1907,8 +1910,8 @@ LoadCtlFromMFError:
             TELTANORGlobal.__ClientServerStatusCallBack.NotifyClient(GetType(QSSXDSProxy), "ReturnMFAsDataTable - Problem setting extract paramaters" & ex.StackTrace)
 
             MsgBox("ReturnMFAsDataTable - Error trying to create object dictionary - probably an invalid field name." & vbNewLine _
-            & "Record:" & slice.FullName & vbNewLine _
-            & "Error Msg:" & ex.InnerException.ToString(), MsgBoxStyle.Critical, "ReturnMFAsObjectDictionary - Error")
+            & "Record:" & slice?.FullName & vbNewLine _
+            & "Error Msg:" & If(ex.InnerException, ex).ToString(), MsgBoxStyle.Critical, "ReturnMFAsObjectDictionary - Error")
             Return Nothing
         End Try
 
@@ -2008,8 +2011,8 @@ LoadCtlFromMFError:
             TELTANORGlobal.__ClientServerStatusCallBack.NotifyClient(GetType(QSSXDSProxy), "ReturnMFAsDataTable - Problem setting extract paramaters" & ex.StackTrace)
 
             MsgBox("ReturnMFAsDataTable - Error trying to create object dictionary - probably an invalid field name." & vbNewLine _
-            & "Record:" & tp.FullName & vbNewLine _
-            & "Error Msg:" & ex.InnerException.ToString(), MsgBoxStyle.Critical, "ReturnMFAsObjectDictionary - Error")
+            & "Record:" & tp?.FullName & vbNewLine _
+            & "Error Msg:" & If(ex.InnerException, ex).ToString(), MsgBoxStyle.Critical, "ReturnMFAsObjectDictionary - Error")
             Return Nothing
         End Try
 
@@ -2169,8 +2172,8 @@ LoadCtlFromMFError:
                 TELTANORGlobal.__ClientServerStatusCallBack.NotifyClient(GetType(QSSXDSProxy), "ReturnMFAsDataTable - Problem setting extract paramaters" & ex.StackTrace)
 
                 MsgBox("ReturnMFAsDataTable - Error trying to create object dictionary - probably an invalid field name." & vbNewLine _
-                    & "Record:" & tp.FullName & vbNewLine _
-                    & "Error Msg:" & ex.InnerException.ToString(), MsgBoxStyle.Critical, "ReturnMFAsObjectDictionary - Error")
+                    & "Record:" & tp?.FullName & vbNewLine _
+                    & "Error Msg:" & If(ex.InnerException, ex).ToString(), MsgBoxStyle.Critical, "ReturnMFAsObjectDictionary - Error")
                 Return Nothing
             End Try
         End With
@@ -2202,6 +2205,7 @@ LoadCtlFromMFError:
             FileClose(frNum)
             Return strBuff.Substring(36, 16)
         Catch
+            FileClose(frNum)
             Return ""
         End Try
 

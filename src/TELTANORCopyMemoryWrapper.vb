@@ -72,7 +72,8 @@ Public Class TELTANORCopyMemoryWrapper
         Dim bytes As Byte() = New Byte(size) {}
         Dim ptr As IntPtr = Marshal.AllocHGlobal(size)
 
-        Marshal.StructureToPtr([struct], ptr, True)
+        ' The new memory holds no earlier structure, so there is nothing to free first.
+        Marshal.StructureToPtr([struct], ptr, False)
         Marshal.Copy(ptr, bytes, 0, size)
         Marshal.FreeHGlobal(ptr)
         ' ASCII decoding turns any byte above 127 into "?".
@@ -109,9 +110,9 @@ Public Class TELTANORCopyMemoryWrapper
     End Function
 
     Private Shared Function StringToByteArray(ByVal str As String) As Byte()
-        ' UTF-7 writes plain letters and digits as one byte each, but other characters take
-        ' several bytes, so byte count can exceed string length.
-        Dim enc As New System.Text.UTF7Encoding()
+        ' ASCII, as ByteArrayToString reads it: one byte for each character, so the fields keep
+        ' their places.
+        Dim enc As New System.Text.ASCIIEncoding()
         Return enc.GetBytes(str)
     End Function
 End Class

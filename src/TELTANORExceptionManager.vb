@@ -10,7 +10,7 @@ Imports System.Threading
 
 Public Class TELTANORExceptionManager
     Private Shared ReadOnly _MaxFileSize As Long = 10485760 '10MB
-    Private Shared ReadOnly _REQUESTURL As String = "http://www.teltanor.example/cgi-bin/errorpost.cgi?Exception+Report|"
+    Private Shared ReadOnly _REQUESTURL As String = "https://www.teltanor.example/cgi-bin/errorpost.cgi?Exception+Report|"
     Private Shared _LogFilePath As String = Nothing
     Private Shared _UserName As String
     Private Shared _UserDistrict As String
@@ -27,6 +27,7 @@ Public Class TELTANORExceptionManager
     Private Shared _WindowsCurrUserInfo As String
     Private Shared _DisableEmail As Boolean
     Private Shared _IsBusy As Boolean
+    Private Shared ReadOnly _IsBusyLock As New Object
     Private Shared _LastException As Exception
     Private Shared _ProgrammerDefinedInfo As New Dictionary(Of String, Object)
 
@@ -226,9 +227,9 @@ Public Class TELTANORExceptionManager
             Dim strAppName As String = TELTANORGlobal.ApplicationFriendlyName
             If String.IsNullOrEmpty(strAppName) Then strAppName = Assy
             Dim strVersion As String = FileVersionInfo.GetVersionInfo(trgetAssy).FileVersion
-            ' Drops the last four characters, assuming a dot plus a three-letter extension:
-            ' "Grades.dll" gives "Grades".
-            strAppName = Assy.Substring(0, Assy.Length - 4) 'Remove the .DLL or .EXE
+            ' Without a friendly name, drops the last four characters, assuming a dot plus a
+            ' three-letter extension: "Grades.dll" gives "Grades".
+            If strAppName = Assy Then strAppName = Assy.Substring(0, Assy.Length - 4) 'Remove the .DLL or .EXE
 
             msg.AppendLine(strAppName)
             msg.Append("|")
@@ -304,9 +305,12 @@ Public Class TELTANORExceptionManager
     Public Shared Function EmailException(ByVal ex As Exception, ByRef opInfo As String) As Boolean
         ' Re-entrancy guard: a report raised while another is being built or sent returns False at
         ' once, sends nothing and leaves opInfo unchanged. The flag is cleared after the Try
-        ' block, so a failure in any step still releases it.
-        If _IsBusy Then Return False
-        _IsBusy = True
+        ' block, so a failure in any step still releases it. The lock lets one thread at a time
+        ' test and take it.
+        SyncLock _IsBusyLock
+            If _IsBusy Then Return False
+            _IsBusy = True
+        End SyncLock
         Dim result As Boolean = False
         Try
             Dim qex As TELTANORException = TELTANORException.FromException(ex)
@@ -323,7 +327,7 @@ Public Class TELTANORExceptionManager
             opInfo = purposedMsg
             purposedMsg = URLEncodeMessage(purposedMsg)
             ' The encoded report is appended straight after the trailing "|" of the request URL,
-            ' so the whole report travels in the query string of a GET request.
+            ' so the whole report travels in the query string of a GET request, over HTTPS.
             Dim reqMsg As String = _REQUESTURL & purposedMsg
             Dim actCHARMAX As Integer
             'current is IE mid 60010 empty firefox 65519 Characters
@@ -336,13 +340,15 @@ Public Class TELTANORExceptionManager
             ' effect.
             If reqMsg.Length > actCHARMAX Then reqMsg = reqMsg.Substring(0, actCHARMAX)
             Dim req As HttpWebRequest = WebRequest.Create(reqMsg)
-            ' A non-success status makes GetResponse throw, which lands in the Catch and leaves
-            ' the result False.
+            ' A non-success status makes GetResponse throw, which lands in the Catch, where that
+            ' response is closed, and leaves the result False.
             Dim res As HttpWebResponse = req.GetResponse
             If res.StatusCode = HttpStatusCode.OK Then
                 result = True
             End If
             res.Close()
+        Catch ex_web As WebException When ex_web.Response IsNot Nothing
+            ex_web.Response.Close()
         Catch ex_access As Exception
         End Try
         _IsBusy = False

@@ -215,7 +215,8 @@ Public Class TELTANORFormPrinter
             With _formToPrint
                 Dim g As Graphics
                 g = .CreateGraphics
-                ' the form's image
+                ' the form's image; the one from the last call is let go first
+                If formImage IsNot Nothing Then formImage.Dispose()
                 If fullWindow Then
                     formImage = New Bitmap(.Width, .Height, g)
                 Else ' client rectangle
@@ -294,35 +295,40 @@ Public Class TELTANORFormPrinter
             End If
             ' get the printable area shrunk by 15 units on each side
             Dim inflatedMarginBounds As RectangleF = Rectangle.Inflate(Rectangle.Truncate(marginBounds), -15, -15)
-            Dim fontToUse As Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-            ' The RectangleF structure defines an ordered pair of floating-point numbers that specifies the Location of the upper-left corner of a rectangle and the Width and Height of the rectangle.
-            Dim xLocation As Single = marginBounds.Left
-            Dim yLocation As Single = marginBounds.Top
-            Dim iWidth As Single = 0
-            Dim iHeight As Single = 0
-            If _formToPrint.Width > inflatedMarginBounds.Width Then
-                iWidth = inflatedMarginBounds.Width
-            Else
-                iWidth = _formToPrint.Width
-            End If
-            ' Keeps 30 units below the image for the footer. Width and height are capped
-            ' separately, with form pixels taken directly as page units.
-            If _formToPrint.Height > inflatedMarginBounds.Height - 30 Then
-                iHeight = inflatedMarginBounds.Height - 30
-            Else
-                iHeight = _formToPrint.Height
-            End If
-            Dim printArea As New RectangleF(xLocation, yLocation, iWidth, iHeight)
-            ' Draws the image at the top left of the printable area
-            e.Graphics.DrawImage(formImage, printArea)
+            Using fontToUse As Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+                ' The RectangleF structure defines an ordered pair of floating-point numbers that specifies the Location of the upper-left corner of a rectangle and the Width and Height of the rectangle.
+                Dim xLocation As Single = marginBounds.Left
+                Dim yLocation As Single = marginBounds.Top
+                Dim iWidth As Single = 0
+                Dim iHeight As Single = 0
+                If _formToPrint.Width > inflatedMarginBounds.Width Then
+                    iWidth = inflatedMarginBounds.Width
+                Else
+                    iWidth = _formToPrint.Width
+                End If
+                ' Keeps 30 units below the image for the footer. Form pixels are taken directly as
+                ' page units.
+                If _formToPrint.Height > inflatedMarginBounds.Height - 30 Then
+                    iHeight = inflatedMarginBounds.Height - 30
+                Else
+                    iHeight = _formToPrint.Height
+                End If
+                ' Both sides take the smaller of the two caps' ratios, so the image keeps its shape.
+                Dim ratio As Single = Math.Min(iWidth / _formToPrint.Width, iHeight / _formToPrint.Height)
+                iWidth = _formToPrint.Width * ratio
+                iHeight = _formToPrint.Height * ratio
+                Dim printArea As New RectangleF(xLocation, yLocation, iWidth, iHeight)
+                ' Draws the image at the top left of the printable area
+                e.Graphics.DrawImage(formImage, printArea)
 
-            If Not _IncludeUserInfo Then Exit Sub
-            ' The footer is rebuilt on each page, so its time is the print time rather than the
-            ' capture time.
-            PrepareFootNote()
-            If _footNote Is Nothing Then Exit Sub
-            ' The footer is drawn 25 units from the left and 25 above the printable height.
-            e.Graphics.DrawString(_footNote, fontToUse, Brushes.Black, 25, marginBounds.Height - 25)
+                If Not _IncludeUserInfo Then Exit Sub
+                ' The footer is rebuilt on each page, so its time is the print time rather than the
+                ' capture time.
+                PrepareFootNote()
+                If _footNote Is Nothing Then Exit Sub
+                ' The footer is drawn 25 units from the left and 25 above the printable height.
+                e.Graphics.DrawString(_footNote, fontToUse, Brushes.Black, 25, marginBounds.Height - 25)
+            End Using
         Catch ex As Exception
             TELTANORExceptionManager.LogException(ex, True)
         End Try

@@ -18,15 +18,18 @@ Public Class TELTANORMailManager
             ' Set before the message is built, so IsBusy stays True for the whole send; both exits
             ' clear it.
             _isBusy = True
-            Dim EmailManager As New System.Net.Mail.MailMessage()
-            EmailManager.From = New MailAddress(senderEmail)
-            EmailManager.To.Add(addressee)
-            EmailManager.Subject = subject
-            EmailManager.Body = Msg
-            Dim smtpClient As New SmtpClient("smtp.example")
-            ' Send blocks until the server answers. Any exception, including a malformed or empty
-            ' sender or recipient address, ends in the catch and returns False.
-            smtpClient.Send(EmailManager)
+            ' The message and the client are disposed when the send ends, either way.
+            Using EmailManager As New System.Net.Mail.MailMessage()
+                EmailManager.From = New MailAddress(senderEmail)
+                EmailManager.To.Add(addressee)
+                EmailManager.Subject = subject
+                EmailManager.Body = Msg
+                Using smtpClient As New SmtpClient("smtp.example")
+                    ' Send blocks until the server answers. Any exception, including a malformed or
+                    ' empty sender or recipient address, ends in the catch and returns False.
+                    smtpClient.Send(EmailManager)
+                End Using
+            End Using
             _isBusy = False
             Return True
         Catch ex As Exception

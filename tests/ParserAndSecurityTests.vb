@@ -31,13 +31,15 @@ Public Class ParserAndSecurityTests
         Assert.Equal({"W", "3", "N"}, {ARS020.access_flag, ARS020.dist_flag, ARS020.delete_flag})
         ARS021.LoadUserSec("R4 NNNN")
         Assert.Equal({"R", "4", "N"}, {ARS021.access_flag, ARS021.dist_flag, ARS021.delete_flag})
-        ' A short string changes the flags it reaches, keeps the rest and is kept whole.
-        ARS010.LoadUserSec("N5 Y")
-        Assert.Equal({"N", "5", "Y", "N"}, {ARS010.access_flag, ARS010.dist_flag, ARS010.add_flag, ARS010.inspect_flag})
-        Assert.Equal("N5 Y", ARS010.ToString())
-        ARS021.LoadUserSec("W")
-        Assert.Equal({"W", "4"}, {ARS021.access_flag, ARS021.dist_flag})
-        Assert.Equal("W", ARS021.all_data)
+        ' A short string, or none, is refused and changes nothing.
+        Assert.Throws(Of ArgumentException)(Sub() ARS010.LoadUserSec("N5 Y"))
+        Assert.Throws(Of ArgumentException)(Sub() ARS011.LoadUserSec("N5 YYYYPOST"))
+        Assert.Throws(Of ArgumentException)(Sub() ARS020.LoadUserSec(Nothing))
+        Assert.Throws(Of ArgumentException)(Sub() ARS021.LoadUserSec("W"))
+        Assert.Equal({"W", "1", "N", "W1 YNYNY"}, {ARS010.access_flag, ARS010.dist_flag, ARS010.inspect_flag, ARS010.ToString()})
+        Assert.Equal({"R", "2", "Y", "R2 NYNYPOSTY"}, {ARS011.access_flag, ARS011.dist_flag, ARS011.allow_cash, ARS011.ToString()})
+        Assert.Equal({"W", "3", "W3 YYYN"}, {ARS020.access_flag, ARS020.dist_flag, ARS020.ToString()})
+        Assert.Equal({"R", "4", "R4 NNNN"}, {ARS021.access_flag, ARS021.dist_flag, ARS021.all_data})
     End Sub
 
     <Fact>

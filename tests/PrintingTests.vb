@@ -22,7 +22,7 @@ Public Class PrintingTests
         Return pdf
     End Function
 
-    Private Shared Function Run(ByVal tool As String, ByVal arguments As String) As String
+    Friend Shared Function Run(ByVal tool As String, ByVal arguments As String) As String
         Using p = Process.Start(New ProcessStartInfo(tool, arguments) With {.UseShellExecute = False, .RedirectStandardOutput = True})
             Return p.StandardOutput.ReadToEnd
         End Using
@@ -58,6 +58,11 @@ Public Class PrintingTests
         pdf = PrintedPdf(Sub() Assert.True(TELTANORFormPrinter.PrintForm(f, False, False, False, name)))
         Assert.Matches("image +" & f.ClientSize.Width & " +" & f.ClientSize.Height & " ", Poppler("pdfimages", pdf))
         Assert.DoesNotContain("GUser:", PdfText(pdf))
+        ' A form wider than the page is shrunk to it whole: as many dots an inch across as down.
+        f.Width = 1600
+        pdf = PrintedPdf(Sub() Assert.True(TELTANORFormPrinter.PrintForm(f, True, False, False, name)))
+        Dim ppi = Poppler("pdfimages", pdf).Split({vbLf}, StringSplitOptions.RemoveEmptyEntries).Last.Split({" "c}, StringSplitOptions.RemoveEmptyEntries)
+        Assert.Equal(ppi(12), ppi(13))
         f.Close()
     End Sub
 

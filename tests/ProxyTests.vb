@@ -15,6 +15,11 @@ Public Class ProxyTests
         Assert.True(__DoneGettingSettings)
         Assert.Equal({"COLUMNS", "SORT"}, _caller.Settings.Select(Function(e) e.Key))
         Assert.Equal("ACCOUNT", QSSXDSProxy.SettingValue("display ", "sort"))
+        Assert.True(_caller.Has("NotifyClient Done strSettingValue   value:ACCOUNT"))
+        ' Without a status callback the setting is still found.
+        __ClientServerStatusCallBack = Nothing
+        Assert.Equal("ACCOUNT", QSSXDSProxy.SettingValue("DISPLAY", "SORT", "none"))
+        __ClientServerStatusCallBack = _caller
         Assert.Equal("Columns shown", QSSXDSProxy.SettingDesc("DISPLAY", "COLUMNS"))
         Assert.Equal("none", QSSXDSProxy.SettingValue("DISPLAY", "WIDTH", "none"))
         Assert.Null(QSSXDSProxy.SettingDesc("DISPLAY", "WIDTH"))
@@ -132,6 +137,9 @@ Public Class ProxyTests
         GlobalWriteAccess = False
         QSSXDSProxy.ResetGlobalSecurityAccessFlag("FIN", "GL")
         Assert.True(GlobalWriteAccess)
+        ' A module without write access takes it away again.
+        QSSXDSProxy.ResetGlobalSecurityAccessFlag("HR", "PAY")
+        Assert.False(GlobalWriteAccess)
 
         ' Another year was not set up, so nothing is available there.
         QSSXDSProxy.SecurityRequestForModule("HR", "PAY", "23")

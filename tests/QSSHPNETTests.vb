@@ -22,8 +22,12 @@ Public Class QSSHPNETTests
         Assert.Equal(200.0, CDbl(QSSHPNET.COMPToVar(s2, 0)), 6)
         Assert.Equal(10.0, CDbl(QSSHPNET.COMPToVar(s4, 2)), 6)
         Assert.Equal(-1234.56, CDbl(QSSHPNET.COMPToVar(s8, 2)), 6)
-        ' Ten digits in all, or a field of another length, has no COMP form.
-        Assert.Null(QSSHPNET.VarToCOMP(1, 8, 2))
+        ' Ten digits in all take the eight bytes; no digits, or a field of another length, has no
+        ' COMP form.
+        Dim s10 = QSSHPNET.VarToCOMP(12345678.9, 8, 2)
+        Assert.Equal({&H0, &H0, &H0, &H0, &H49, &H96, &H2, &HD2}, Bytes(s10))
+        Assert.Equal(12345678.9, CDbl(QSSHPNET.COMPToVar(s10, 2)), 6)
+        Assert.Null(QSSHPNET.VarToCOMP(1, 0, 0))
         Assert.Null(QSSHPNET.COMPToVar("abc", 0))
     End Sub
 

@@ -42,6 +42,20 @@ Public Class ServicesTests
         End Try
     End Function
 
+    ''' <summary>
+    ''' A self-signed certificate for the report server's name, made by openssl in a form that
+    ''' Mono reads.
+    ''' </summary>
+    Private Shared Function ReportServerCertificate() As Security.Cryptography.X509Certificates.X509Certificate2
+        Dim folder = Path.Combine(Caller.DataRoot, "cert")
+        Directory.CreateDirectory(folder)
+        Dim key = Path.Combine(folder, "report.key"), crt = Path.Combine(folder, "report.crt"), pfx = Path.Combine(folder, "report.pfx")
+        PrintingTests.Run("openssl", "genpkey -quiet -algorithm RSA -out """ & key & """")
+        PrintingTests.Run("openssl", "req -x509 -days 1 -subj /CN=www.teltanor.example -key """ & key & """ -out """ & crt & """")
+        PrintingTests.Run("openssl", "pkcs12 -export -passout pass:x -keypbe PBE-SHA1-3DES -certpbe PBE-SHA1-3DES -macalg sha1 -inkey """ & key & """ -in """ & crt & """ -out """ & pfx & """")
+        Return New Security.Cryptography.X509Certificates.X509Certificate2(pfx, "x")
+    End Function
+
     <Fact>
     Public Sub ExceptionReportIsLoggedAndPosted()
         Directory.CreateDirectory(Path.Combine(Caller.DataRoot, "QCCUser", "JSMITH", "temp"))
@@ -50,15 +64,20 @@ Public Class ServicesTests
         TELTANORExceptionManager.AddProgrammerDefinedInfo("Screen", "GL010", True)
         Dim ex = Raised()
         Dim report As String
-        Using server As New ErrorPost.ErrorPostServer(18089)
+        ' The report goes over HTTPS; this process trusts the stand-in's own certificate.
+        Dim certificate = ReportServerCertificate()
+        Net.ServicePointManager.ServerCertificateValidationCallback = Function(s, c, chain, errors) errors = Net.Security.SslPolicyErrors.None OrElse c.GetCertHashString = certificate.GetCertHashString
+        Using server As New ErrorPost.ErrorPostServer(18089, certificate)
             report = TELTANORExceptionManager.LogException(ex)
-            Assert.True(Caller.PumpUntil(Function() server.Received.Count = 1))
-            Assert.StartsWith("GET http://www.teltanor.example/cgi-bin/errorpost.cgi?Exception Report|", server.Received.Single)
-            Assert.Contains("Ledger closed", server.Received.Single)
+            Assert.True(Caller.PumpUntil(Function() server.Received.Count = 2))
+            Assert.Equal("CONNECT www.teltanor.example:443 HTTP/1.1", server.Received.ElementAt(0))
+            Assert.StartsWith("GET /cgi-bin/errorpost.cgi?Exception Report|", server.Received.ElementAt(1))
+            Assert.Contains("Ledger closed", server.Received.ElementAt(1))
             ' Each report lets go of its connection, so later ones go out too.
             Assert.Equal({True, True, True}, Enumerable.Range(1, 3).Select(Function(i) TELTANORExceptionManager.EmailException(ex)).ToArray)
-            Assert.Equal(4, server.Received.Count)
+            Assert.Equal(8, server.Received.Count)
         End Using
+        Net.ServicePointManager.ServerCertificateValidationCallback = Nothing
         For Each part In {"|JSMITH|12|QDBI|30100|", "|5.2.1|ACME|Ledger closed|", "Screen = GL010", "V2" & Environment.NewLine & "|24|"}
             Assert.Contains(part, report)
         Next

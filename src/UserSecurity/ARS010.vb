@@ -127,10 +127,11 @@ Namespace UserSecurity
 
 
         ''' <summary>
-        ''' Needs at least 8 characters. With a shorter string or Nothing, Substring throws part way
-        ''' through: earlier flags take the new values while later ones keep their old values.
+        ''' Needs at least 8 characters. A shorter string or Nothing throws ArgumentException and
+        ''' changes no flag and not all_data.
         ''' </summary>
         Public Shared Sub LoadUserSec(ByVal strValues As String)
+            If Len(strValues) < 8 Then Throw New ArgumentException("The security string needs 8 characters.", NameOf(strValues))
             Try
                 _access_flag = strValues.Substring(0, 1)
                 _dist_flag = strValues.Substring(1, 1)
@@ -141,7 +142,6 @@ Namespace UserSecurity
                 _act_map_flag = strValues.Substring(7, 1)
             Catch ex As System.Exception
             Finally
-                ' Set even when parsing fails, so all_data can disagree with the individual flags.
                 _all_data = strValues
             End Try
         End Sub

@@ -145,10 +145,11 @@ Namespace UserSecurity
 
 
         ''' <summary>
-        ''' Needs at least 12 characters. With a shorter string or Nothing, Substring throws part
-        ''' way through and only the flags read before that point are updated.
+        ''' Needs at least 12 characters. A shorter string or Nothing throws ArgumentException and
+        ''' changes no flag and not all_data.
         ''' </summary>
         Public Shared Sub LoadUserSec(ByVal strValues As String)
+            If Len(strValues) < 12 Then Throw New ArgumentException("The security string needs 12 characters.", NameOf(strValues))
             Try
                 _access_flag = strValues.Substring(0, 1)
                 _dist_flag = strValues.Substring(1, 1)
@@ -160,7 +161,6 @@ Namespace UserSecurity
                 _allow_cash = strValues.Substring(11, 1)
             Catch ex As System.Exception
             Finally
-                ' Set even when parsing fails, so all_data can disagree with the individual flags.
                 _all_data = strValues
             End Try
         End Sub

@@ -9,10 +9,11 @@ Namespace UserSecurity
 		Public Shared Property all_data() As String = "N0 YYYY"
 
 		''' <summary>
-		''' Needs at least seven characters. A shorter string stops partway, so the earlier flags
-		''' change and the later ones keep their old values. all_data still takes the new string.
+		''' Needs at least seven characters. A shorter string or Nothing throws ArgumentException and
+		''' changes no flag and not all_data.
 		''' </summary>
 		Public Shared Sub LoadUserSec(ByVal strValues As String)
+			If Len(strValues) < 7 Then Throw New ArgumentException("The security string needs 7 characters.", NameOf(strValues))
 			Try
 				access_flag = strValues.Substring(0, 1)
 				dist_flag = strValues.Substring(1, 1)
