@@ -14,6 +14,7 @@ Namespace ErrorPost
 
         Public ReadOnly Received As New Concurrent.ConcurrentQueue(Of String)
         Private ReadOnly _certificate As X509Certificate2
+        Private Const Answer As String = "HTTP/1.0 200 OK" & vbCrLf & "Content-Length: 2" & vbCrLf & vbCrLf & "OK"
 
         Public Sub New(ByVal port As Integer, ByVal certificate As X509Certificate2)
             MyBase.New(port)
@@ -27,11 +28,11 @@ Namespace ErrorPost
                 Using tls As New SslStream(writer.BaseStream)
                     tls.AuthenticateAsServer(_certificate)
                     ReadRequest(New StreamReader(tls))
-                    Dim answer = Text.Encoding.ASCII.GetBytes("HTTP/1.0 200 OK" & vbCrLf & "Content-Length: 2" & vbCrLf & vbCrLf & "OK")
-                    tls.Write(answer, 0, answer.Length)
+                    Dim tlsWriter As New StreamWriter(tls) With {.AutoFlush = True}
+                    tlsWriter.Write(Answer)
                 End Using
             Else
-                writer.Write("HTTP/1.0 200 OK" & vbCrLf & "Content-Length: 2" & vbCrLf & vbCrLf & "OK")
+                writer.Write(Answer)
             End If
         End Sub
 
