@@ -197,7 +197,7 @@ Partial Public NotInheritable Class QSSXDSProxy
             .Key = UCase(RTrim(pstrKey))
         End With
 
-        TELTANORGlobal.__frmStatus.Add_Status(6, "AddSettingsRequest " & " UserID:" & udtSE.UserID & "  AppID:" & udtSE.AppID & "  ModID:" & udtSE.ModID & "  Section:" & udtSE.Section & "   Key:" & udtSE.Key)
+        TELTANORGlobal.__frmStatus.Add_Status(LogType.Ldbg, "AddSettingsRequest " & " UserID:" & udtSE.UserID & "  AppID:" & udtSE.AppID & "  ModID:" & udtSE.ModID & "  Section:" & udtSE.Section & "   Key:" & udtSE.Key)
         TELTANORGlobal.__ClientServerStatusCallBack.NotifyClient(GetType(QSSXDSProxy), "AddSettingsRequest " & " UserID:" & udtSE.UserID & "  AppID:" & udtSE.AppID & "  ModID:" & udtSE.ModID & "  Section:" & udtSE.Section & "   Key:" & udtSE.Key)
 
         AddSettingsRequest = _XDSRequest.AddSettingsRequest(udtSE, pbooClearPrevious)
@@ -215,7 +215,7 @@ Partial Public NotInheritable Class QSSXDSProxy
             ' callers can poll it.
             TELTANORGlobal.__DoneGettingSettings = False
             _XDSRequest.GetRequestedSettings()
-            TELTANORGlobal.__frmStatus.Add_Status(6, "GetRequestedSettings sent to XDS")
+            TELTANORGlobal.__frmStatus.Add_Status(LogType.Ldbg, "GetRequestedSettings sent to XDS")
             TELTANORGlobal.__ClientServerStatusCallBack.NotifyClient(GetType(QSSXDSProxy), "GetRequestedSettings sent to XDS")
 
         Catch ex As Exception
@@ -257,7 +257,7 @@ Partial Public NotInheritable Class QSSXDSProxy
         ' With communication lost only the status messages run, and the function falls off its end
         ' returning 0. The cache is not touched.
         If TELTANORClass.LostQCC = True Then
-            TELTANORGlobal.__frmStatus.Add_Status(6, "AddSettingsUpdate " & " Unable to Save Setting ... Communications With XDS Lost")
+            TELTANORGlobal.__frmStatus.Add_Status(LogType.Ldbg, "AddSettingsUpdate " & " Unable to Save Setting ... Communications With XDS Lost")
             TELTANORGlobal.__ClientServerStatusCallBack.NotifyClient(GetType(QSSXDSProxy), "AddSettingsUpdate " & " Unable to Save Setting ... Communications With XDS Lost")
 
         Else
@@ -272,7 +272,7 @@ Partial Public NotInheritable Class QSSXDSProxy
                 .Desc = pstrDesc
             End With
 
-            TELTANORGlobal.__frmStatus.Add_Status(6, "AddSettingsUpdate " & " UserID:" & udtSE.UserID & "  AppID:" & udtSE.AppID & "  ModID:" & udtSE.ModID & "  Section:" & udtSE.Section & "   Key:" & udtSE.Key)
+            TELTANORGlobal.__frmStatus.Add_Status(LogType.Ldbg, "AddSettingsUpdate " & " UserID:" & udtSE.UserID & "  AppID:" & udtSE.AppID & "  ModID:" & udtSE.ModID & "  Section:" & udtSE.Section & "   Key:" & udtSE.Key)
             TELTANORGlobal.__ClientServerStatusCallBack.NotifyClient(GetType(QSSXDSProxy), "AddSettingsUpdate " & " UserID:" & udtSE.UserID & "  AppID:" & udtSE.AppID & "  ModID:" & udtSE.ModID & "  Section:" & udtSE.Section & "   Key:" & udtSE.Key)
 
             Dim lngReturn As Integer = 0
@@ -302,7 +302,7 @@ Partial Public NotInheritable Class QSSXDSProxy
                     _SettingsEntry(UBound(_SettingsEntry)) = udtSE
                 End If
             Catch ex As Exception
-                TELTANORGlobal.__frmStatus.Add_Status(6, "AddSettingsUpdate " & " Unable to Save Setting ... Communications With XDS Lost. " & ex.Message)
+                TELTANORGlobal.__frmStatus.Add_Status(LogType.Ldbg, "AddSettingsUpdate " & " Unable to Save Setting ... Communications With XDS Lost. " & ex.Message)
                 TELTANORGlobal.__ClientServerStatusCallBack.NotifyClient(GetType(QSSXDSProxy), "AddSettingsUpdate " & " Unable to Save Setting ... Communications With XDS Lost. " & ex.Message)
             End Try
 
@@ -333,14 +333,14 @@ Partial Public NotInheritable Class QSSXDSProxy
             If TELTANORClass.LostQCC = True Then
             Else
 
-                TELTANORGlobal.__frmStatus.Add_Status(6, "Start  UpdateSettings")
+                TELTANORGlobal.__frmStatus.Add_Status(LogType.Ldbg, "Start  UpdateSettings")
                 TELTANORGlobal.__ClientServerStatusCallBack.NotifyClient(GetType(QSSXDSProxy), "Start  UpdateSettings")
 
                 ' Set True again by the DoneUpdatingSettings handler.
                 TELTANORGlobal.__DoneUpdatingSettings = False
                 _XDSRequest.UpdateSettings()
 
-                TELTANORGlobal.__frmStatus.Add_Status(6, "Done  UpdateSettings")
+                TELTANORGlobal.__frmStatus.Add_Status(LogType.Ldbg, "Done  UpdateSettings")
                 TELTANORGlobal.__ClientServerStatusCallBack.NotifyClient(GetType(QSSXDSProxy), "Done  UpdateSettings")
             End If
 
@@ -391,12 +391,12 @@ Partial Public NotInheritable Class QSSXDSProxy
 
         ReDim Preserve _SettingsEntry(UBound(_SettingsEntry) + 1)
         _SettingsEntry(UBound(_SettingsEntry)) = SE
-        TELTANORGlobal.__frmStatus.Add_Status(6, "Receive DoneGettingSettings")
+        TELTANORGlobal.__frmStatus.Add_Status(LogType.Ldbg, "Receive DoneGettingSettings")
         TELTANORGlobal.__ClientServerStatusCallBack.NotifyClient(GetType(QSSXDSProxy), "Receive DoneGettingSettings")
         ' While shutting down, the last entry is still stored, but the done flag and the client
         ' callback are skipped.
         If booLastOne = True AndAlso TELTANORGlobal.__ProgramShuttingDown = False Then
-            TELTANORGlobal.__frmStatus.Add_Status(6, "Receive DoneGettingSettings - Last one")
+            TELTANORGlobal.__frmStatus.Add_Status(LogType.Ldbg, "Receive DoneGettingSettings - Last one")
             TELTANORGlobal.__ClientServerStatusCallBack.NotifyClient(GetType(QSSXDSProxy), "Receive DoneGettingSettings - Last one")
             TELTANORGlobal.__DoneGettingSettings = True
             Dim idx As Integer = 0
@@ -434,7 +434,7 @@ Partial Public NotInheritable Class QSSXDSProxy
                                          Optional ByVal strDefault As String = Nothing) As String
         Dim lngCount As Integer
 
-        TELTANORGlobal.__frmStatus.Add_Status(6, "Start strSettingValue  Section:" & section & "  Key:" & Key)
+        TELTANORGlobal.__frmStatus.Add_Status(LogType.Ldbg, "Start strSettingValue  Section:" & section & "  Key:" & Key)
         If TELTANORGlobal.__ClientServerStatusCallBack IsNot Nothing Then _
                         TELTANORGlobal.__ClientServerStatusCallBack.NotifyClient(GetType(QSSXDSProxy),
                                 "Start strSettingValue  Section:" & section & "  Key:" & Key)
@@ -449,14 +449,14 @@ Partial Public NotInheritable Class QSSXDSProxy
                     _ModID = _SettingsEntry(lngCount).ModID AndAlso _
                         section = _SettingsEntry(lngCount).Section AndAlso _
                             Key = _SettingsEntry(lngCount).Key Then
-                TELTANORGlobal.__frmStatus.Add_Status(6, "Done strSettingValue   value:" & _SettingsEntry(lngCount).Value)
+                TELTANORGlobal.__frmStatus.Add_Status(LogType.Ldbg, "Done strSettingValue   value:" & _SettingsEntry(lngCount).Value)
                 If TELTANORGlobal.__ClientServerStatusCallBack IsNot Nothing Then _
                         TELTANORGlobal.__ClientServerStatusCallBack.NotifyClient(GetType(QSSXDSProxy), "Done strSettingValue   value:" & _SettingsEntry(lngCount).Value)
                 Return _SettingsEntry(lngCount).Value
             End If
         Next lngCount
         'settings was not found
-        TELTANORGlobal.__frmStatus.Add_Status(6, "Done strSettingValue  using default  value:" & strDefault)
+        TELTANORGlobal.__frmStatus.Add_Status(LogType.Ldbg, "Done strSettingValue  using default  value:" & strDefault)
         If TELTANORGlobal.__ClientServerStatusCallBack IsNot Nothing Then _
                         TELTANORGlobal.__ClientServerStatusCallBack.NotifyClient(GetType(QSSXDSProxy),
                                 "Done strSettingValue  using default  value:" & strDefault)
@@ -475,7 +475,7 @@ Partial Public NotInheritable Class QSSXDSProxy
                                          Optional ByVal strDefault As String = Nothing) As String
         Dim lngCount As Integer
 
-        TELTANORGlobal.__frmStatus.Add_Status(6, "Start strSettingDesc  Section:" & section & "  Key:" & Key)
+        TELTANORGlobal.__frmStatus.Add_Status(LogType.Ldbg, "Start strSettingDesc  Section:" & section & "  Key:" & Key)
         TELTANORGlobal.__ClientServerStatusCallBack.NotifyClient(GetType(QSSXDSProxy), "Start strSettingDesc  Section:" & section & "  Key:" & Key)
 
 
@@ -489,7 +489,7 @@ Partial Public NotInheritable Class QSSXDSProxy
                         section = _SettingsEntry(lngCount).Section AndAlso _
                             Key = _SettingsEntry(lngCount).Key Then
 
-                TELTANORGlobal.__frmStatus.Add_Status(6, "Done strSettingDesc   desc:" & _SettingsEntry(lngCount).Desc)
+                TELTANORGlobal.__frmStatus.Add_Status(LogType.Ldbg, "Done strSettingDesc   desc:" & _SettingsEntry(lngCount).Desc)
                 TELTANORGlobal.__ClientServerStatusCallBack.NotifyClient(GetType(QSSXDSProxy), "Done strSettingDesc   desc:" & _SettingsEntry(lngCount).Desc)
 
                 Return _SettingsEntry(lngCount).Desc
@@ -498,7 +498,7 @@ Partial Public NotInheritable Class QSSXDSProxy
         'settings was not found
         If strDefault IsNot Nothing Then
 
-            TELTANORGlobal.__frmStatus.Add_Status(6, "Done strSettingDesc   using default  desc:" & strDefault)
+            TELTANORGlobal.__frmStatus.Add_Status(LogType.Ldbg, "Done strSettingDesc   using default  desc:" & strDefault)
             TELTANORGlobal.__ClientServerStatusCallBack.NotifyClient(GetType(QSSXDSProxy), "Done strSettingDesc   using default  desc:" & strDefault)
 
             Return strDefault
@@ -550,20 +550,20 @@ Partial Public NotInheritable Class QSSXDSProxy
         On Error GoTo LoadCtlFromMFError
 
         If pcolData Is Nothing Then
-            TELTANORGlobal.__frmStatus.Add_Status(6, "Collection was empty for " & pstrListName & " in LoadCtlFromMF")
+            TELTANORGlobal.__frmStatus.Add_Status(LogType.Ldbg, "Collection was empty for " & pstrListName & " in LoadCtlFromMF")
             TELTANORGlobal.__ClientServerStatusCallBack.NotifyClient(GetType(QSSXDSProxy), "Collection was empty for " & pstrListName & " in LoadCtlFromMF")
             Exit Sub
         End If
 
         If pcolData.Count = 0 Then
-            TELTANORGlobal.__frmStatus.Add_Status(6, "Collection was empty for " & pstrListName & " in LoadCtlFromMF")
+            TELTANORGlobal.__frmStatus.Add_Status(LogType.Ldbg, "Collection was empty for " & pstrListName & " in LoadCtlFromMF")
             TELTANORGlobal.__ClientServerStatusCallBack.NotifyClient(GetType(QSSXDSProxy), "Collection was empty for " & pstrListName & " in LoadCtlFromMF")
             Exit Sub
         End If
 
 
         If pcolData.IsValidKey("ITEM_DATA") = False Or pcolData.IsValidKey("TAG_DATA") = False Then
-            TELTANORGlobal.__frmStatus.Add_Status(6, "Tags or items for " & pstrListName & " in LoadCtlFromMF")
+            TELTANORGlobal.__frmStatus.Add_Status(LogType.Ldbg, "Tags or items for " & pstrListName & " in LoadCtlFromMF")
             TELTANORGlobal.__ClientServerStatusCallBack.NotifyClient(GetType(QSSXDSProxy), "Tags or items for " & pstrListName & " in LoadCtlFromMF")
             Exit Sub
         End If
@@ -631,7 +631,7 @@ Partial Public NotInheritable Class QSSXDSProxy
 
         Exit Sub
 LoadCtlFromMFError:
-        TELTANORGlobal.__frmStatus.Add_Status(6, "LoadCtlFromMF - Problems")
+        TELTANORGlobal.__frmStatus.Add_Status(LogType.Ldbg, "LoadCtlFromMF - Problems")
         TELTANORGlobal.__ClientServerStatusCallBack.NotifyClient(GetType(QSSXDSProxy), "LoadCtlFromMF - Problems")
     End Sub
 
@@ -642,7 +642,7 @@ LoadCtlFromMFError:
         Dim lngCounter As Integer, lngCounter2 As Integer
 
         For lngCounter = 1 To lngSlots
-            If direction Then
+            If direction = TELTANOREnumerations.enumShiftArrayFlags.Down Then
                 'shift everything down on index 
                 For lngCounter2 = UBound(strArray) - 1 To LBound(strArray) Step -1
                     strArray(lngCounter2 + 1) = strArray(lngCounter2)
@@ -821,7 +821,7 @@ LoadCtlFromMFError:
             _XDSRequest.SetupMF(colOldSelectionParms)
 
         Catch ex As Exception
-            TELTANORGlobal.__frmStatus.Add_Status(6, "SetupMF - Problem setting extract paramaters")
+            TELTANORGlobal.__frmStatus.Add_Status(LogType.Ldbg, "SetupMF - Problem setting extract paramaters")
             TELTANORGlobal.__ClientServerStatusCallBack.NotifyClient(GetType(QSSXDSProxy), "SetupMF - Problem setting extract paramaters")
         End Try
     End Sub
@@ -1079,7 +1079,7 @@ LoadCtlFromMFError:
         colMessageOut.Add("ProcessSecurity", "CMD")
         colMessageOut.Add("Setup", "Mode")
         colMessageOut.Add(strFiscalYear, "FiscalYear")
-        TELTANORGlobal.__frmStatus.Add_Status(0, "SecurityRequestForModule strFiscalYear>" & strFiscalYear & "<")
+        TELTANORGlobal.__frmStatus.Add_Status(LogType.LOG_NORM, "SecurityRequestForModule strFiscalYear>" & strFiscalYear & "<")
 
         ' ModID joins the application and module names after each passes through
         ' MakeStringProperLength with 16.
@@ -1092,7 +1092,7 @@ LoadCtlFromMFError:
         'this retrieves INCLUDING MIDDLE
         TELTANORGlobal.__colSecurityModules = TELTANORClass.colModuleSecForYear(strFiscalYear)
         TELTANORGlobal.__colSecurityTasks = TELTANORClass.colTaskSecForYear(strFiscalYear)
-        TELTANORGlobal.__frmStatus.Add_Status(0, "SecurityRequestForModule " _
+        TELTANORGlobal.__frmStatus.Add_Status(LogType.LOG_NORM, "SecurityRequestForModule " _
             & " strFiscalYear>" & strFiscalYear & "<" _
             & "Total Modules>" & TELTANORGlobal.__colSecurityModules.Count & "<" _
             & "Total Tasks>" & TELTANORGlobal.__colSecurityTasks.Count & "<")
@@ -1802,7 +1802,7 @@ LoadCtlFromMFError:
             End If
             Return ObjectDictionary
         Catch ex As Exception
-            TELTANORGlobal.__frmStatus.Add_Status(6, "ReturnMFAsCollection - Problem setting extract paramaters" & ex.StackTrace)
+            TELTANORGlobal.__frmStatus.Add_Status(LogType.Ldbg, "ReturnMFAsCollection - Problem setting extract paramaters" & ex.StackTrace)
             TELTANORGlobal.__ClientServerStatusCallBack.NotifyClient(GetType(QSSXDSProxy), "ReturnMFAsCollection - Problem setting extract paramaters" & ex.StackTrace)
 
             MsgBox("ReturnMFAsObjectDictionary - Error trying to create object dictionary - probably an invalid field name." & vbNewLine _
@@ -1906,7 +1906,7 @@ LoadCtlFromMFError:
             End Try
             Return PathDataTable
         Catch ex As Exception
-            TELTANORGlobal.__frmStatus.Add_Status(6, "ReturnMFAsDataTable - Problem setting extract paramaters" & ex.StackTrace)
+            TELTANORGlobal.__frmStatus.Add_Status(LogType.Ldbg, "ReturnMFAsDataTable - Problem setting extract paramaters" & ex.StackTrace)
             TELTANORGlobal.__ClientServerStatusCallBack.NotifyClient(GetType(QSSXDSProxy), "ReturnMFAsDataTable - Problem setting extract paramaters" & ex.StackTrace)
 
             MsgBox("ReturnMFAsDataTable - Error trying to create object dictionary - probably an invalid field name." & vbNewLine _
@@ -2007,7 +2007,7 @@ LoadCtlFromMFError:
             End Try
             Return PathDataTable
         Catch ex As Exception
-            TELTANORGlobal.__frmStatus.Add_Status(6, "ReturnMFAsDataTable - Problem setting extract paramaters" & ex.StackTrace)
+            TELTANORGlobal.__frmStatus.Add_Status(LogType.Ldbg, "ReturnMFAsDataTable - Problem setting extract paramaters" & ex.StackTrace)
             TELTANORGlobal.__ClientServerStatusCallBack.NotifyClient(GetType(QSSXDSProxy), "ReturnMFAsDataTable - Problem setting extract paramaters" & ex.StackTrace)
 
             MsgBox("ReturnMFAsDataTable - Error trying to create object dictionary - probably an invalid field name." & vbNewLine _
@@ -2026,7 +2026,7 @@ LoadCtlFromMFError:
         ' blank first row and the sort. Passing Nothing shows a message box and returns Nothing.
         If IsNothing(Settings) Then
 
-            TELTANORGlobal.__frmStatus.Add_Status(6, "ReturnMFAsDataTable - Problem Problem setting do not exist.")
+            TELTANORGlobal.__frmStatus.Add_Status(LogType.Ldbg, "ReturnMFAsDataTable - Problem Problem setting do not exist.")
             TELTANORGlobal.__ClientServerStatusCallBack.NotifyClient(GetType(QSSXDSProxy), "ReturnMFAsDataTable - Problem setting do not exist.")
 
             MsgBox("No settings were passed for the DataTable Call",
@@ -2168,7 +2168,7 @@ LoadCtlFromMFError:
                 End If
                 Return PathDataTable
             Catch ex As Exception
-                TELTANORGlobal.__frmStatus.Add_Status(6, "ReturnMFAsDataTable - Problem setting extract paramaters" & ex.StackTrace)
+                TELTANORGlobal.__frmStatus.Add_Status(LogType.Ldbg, "ReturnMFAsDataTable - Problem setting extract paramaters" & ex.StackTrace)
                 TELTANORGlobal.__ClientServerStatusCallBack.NotifyClient(GetType(QSSXDSProxy), "ReturnMFAsDataTable - Problem setting extract paramaters" & ex.StackTrace)
 
                 MsgBox("ReturnMFAsDataTable - Error trying to create object dictionary - probably an invalid field name." & vbNewLine _

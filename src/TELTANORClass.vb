@@ -131,7 +131,7 @@ Partial Public NotInheritable Class TELTANORClass
     ''' all give -1, which is Unspecified.
     ''' </summary>
     Public Shared Function HelpDialogModeEnumFromString(str As String) As HelpDialogModeNET
-        Dim ndx As Integer = -1 'represents "Unspecified"
+        Dim ndx As Integer = HelpDialogModeNET.Unspecified
         Dim retVal As HelpDialogModeNET = HelpDialogModeNET.Unspecified
         Try
             If Not String.IsNullOrEmpty(str) Then
@@ -170,7 +170,7 @@ Partial Public NotInheritable Class TELTANORClass
     ''' </summary>
     Private Shared HelpKeyTypeArray() As String = {"mt", "rp", "rx", "us", "mf", "po"}
     Public Shared Function HelpKeyTypeEnumFromString(str As String) As HelpKeyTypeNET
-        Dim ndx As Integer = -1 'represents "Unspecified"
+        Dim ndx As Integer = HelpKeyTypeNET.Unspecified
         Dim retVal As HelpKeyTypeNET = HelpKeyTypeNET.Unspecified
         Try
             If Not String.IsNullOrEmpty(str) Then
@@ -242,7 +242,7 @@ Partial Public NotInheritable Class TELTANORClass
                                                   "finsysimpguide", "fixedassets", "buddevstart", "hrrepjobselector", "hrcodemaint", "hrintro", "invbillman", "qccsetup",
                                                   "empmaintwindow", "oasispersonnel", "oasisenhancedpositioncontrol", "oasispayrollenhanced", "oasispayroll", "oasisperpayquery", "oasispositioncontrol", "oasisretirement", "oasisstores", "oasissubstituteteachertracking"}
     Public Shared Function HelpManualsEnumFromString(str As String) As HelpManualsNET
-        Dim ndx As Integer = -1 'represents "Unspecified"
+        Dim ndx As Integer = HelpManualsNET.Unspecified
         Dim retVal As HelpManualsNET = HelpManualsNET.Unspecified
         Try
             If Not String.IsNullOrEmpty(str) Then
