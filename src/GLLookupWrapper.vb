@@ -6,7 +6,6 @@ Public NotInheritable Class GLLookupWrapper
 	Implements IDisposable
 
 	Private Shared _disposedValue As Boolean = False        ' To detect redundant calls
-	Private disposedValue As Boolean = False
 
 	Friend Shared WithEvents _GLAccountLookup As QSSGLAccountLookup.QSSGLAcctLookup
 
@@ -137,11 +136,11 @@ Public NotInheritable Class GLLookupWrapper
 	''' the process.
 	''' </summary>
 	Shared Sub New()
-		Dim _GLLookupType As Type
+		Dim lookupType As Type
 		Try
-			_GLLookupType = Type.GetTypeFromProgID(
+			lookupType = Type.GetTypeFromProgID(
 							 "QSSGLAccountLookup.QSSGLAcctLookup")
-			_GLAccountLookup = Activator.CreateInstance(_GLLookupType)
+			_GLAccountLookup = Activator.CreateInstance(lookupType)
 		Catch ex As Exception
 		End Try
 		Try
@@ -169,8 +168,7 @@ Public NotInheritable Class GLLookupWrapper
 		End Try
 		If _GLAccountLookup Is Nothing Then
 			Try
-				Dim lookupInstance As New QSSGLAccountLookup.QSSGLAcctLookup
-				_GLAccountLookup = lookupInstance
+				_GLAccountLookup = New QSSGLAccountLookup.QSSGLAcctLookup
 			Catch ex As Exception
 			End Try
 		Else

@@ -862,7 +862,6 @@ Public Class QSSHPNET
     ''' </summary>
     Private Const CHR_NEG As String = "-"
     Private Const CHR_POS As String = "+"
-    Private Const addeddummyval As String = ""
 #End Region
     ''' <summary>
     ''' Copies the bytes of a binary string into a Short.

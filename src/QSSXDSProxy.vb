@@ -1601,7 +1601,6 @@ LoadCtlFromMFError:
         Dim strBuff As String
         Dim strDecrypted As String
         Dim strHeader As String
-        Dim strPTR As String
         Dim strDN_KeyString1 As String
         Dim strDN_KeyString2 As String
 
@@ -1661,7 +1660,6 @@ LoadCtlFromMFError:
         Dim sliceStr As String = ""
         Dim portionOfVar As String = ""
         Dim usingKeyFields As Boolean = False
-        Dim sw As New Stopwatch
 
         ' v starts as a list-display object made by the creation chain below; a KeyFieldsNET entry
         ' in the parameters replaces it.
@@ -1808,7 +1806,6 @@ LoadCtlFromMFError:
             MsgBox("ReturnMFAsObjectDictionary - Error trying to create object dictionary - probably an invalid field name." & vbNewLine _
             & "Record:" & slice?.FullName & "  Fieldname1:" & v.strFieldName1 & "  Fieldname2:" & v.strFieldName2 & "  Fieldname3:" & v.strFieldName3 & "  Fieldname4:" & v.strFieldName4 & vbNewLine _
             & "Error Msg:" & If(ex.InnerException, ex).ToString(), MsgBoxStyle.Critical, "ReturnMFAsObjectDictionary - Error")
-            sw.Stop()
             Return Nothing
         End Try
 

@@ -9,7 +9,7 @@ Public Class TELTANORCommandLineParser
     Public Shared _ArrayToParse() As String
 
     Private Shared _Dic As New Dictionary(Of String, String)
-    Private Shared _Delimiter As Char = CType(",", Char)
+    Private Shared _Delimiter As Char = ","c
 #Region "Structs"
     Private Structure CmdLineArg
         Public ArgName As String
@@ -46,7 +46,7 @@ Public Class TELTANORCommandLineParser
             Dim _cmdLine As CmdLineArg
             For Each line In allLines
                 line = Trim(line)
-                _cmdLine = (ProcessCmdLine(line))
+                _cmdLine = ProcessCmdLine(line)
                 ' Segments without "=" come back with both fields Nothing and are skipped. "a="
                 ' adds "a" with an empty value, and "=b" adds an empty name.
                 If _cmdLine.ArgName IsNot Nothing AndAlso _cmdLine.argValue IsNot Nothing Then
@@ -71,7 +71,7 @@ Public Class TELTANORCommandLineParser
             Dim _cmdLine As CmdLineArg
             For Each line In allLines
                 line = Trim(line)
-                _cmdLine = (ProcessCmdLine(line))
+                _cmdLine = ProcessCmdLine(line)
                 If _cmdLine.ArgName IsNot Nothing AndAlso _cmdLine.argValue IsNot Nothing Then
                     _Dic.Add(_cmdLine.ArgName, _cmdLine.argValue)
                 End If
@@ -106,33 +106,24 @@ Public Class TELTANORCommandLineParser
     ''' between calls, index i of both arrays is one pair.
     ''' </summary>
     Public Shared Function GetCmdLineNames() As String()
-        Dim ar() As String = Nothing
-
         Dim al As New ArrayList()
-        Dim idx As Integer = 0
         For Each s As KeyValuePair(Of String, String) In _Dic
             If s.Key IsNot Nothing Then : al.Add(s.Key) : End If
         Next
-        ar = CType(al.ToArray(GetType(String)), String())
-        Return ar
+        Return CType(al.ToArray(GetType(String)), String())
     End Function
     Public Shared Function GetCmdLineValues() As String()
-        Dim ar() As String = Nothing
-
         Dim al As New ArrayList()
-        Dim idx As Integer = 0
         For Each s As KeyValuePair(Of String, String) In _Dic
             If s.Key IsNot Nothing Then : al.Add(s.Value) : End If
         Next
-        ar = CType(al.ToArray(GetType(String)), String())
-        Return ar
+        Return CType(al.ToArray(GetType(String)), String())
     End Function
 
     ''' <summary>
     ''' An unknown key returns Nothing instead of throwing.
     ''' </summary>
     Public Shared Function GetValueForCmdLineKey(ByVal key As String) As String
-        Dim val As String = Nothing
         If _Dic.ContainsKey(key) Then
             Return _Dic.Item(key)
         Else

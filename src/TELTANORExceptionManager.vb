@@ -89,7 +89,6 @@ Public Class TELTANORExceptionManager
     End Function
 
     Public Shared Function GetFieldFromPackage(ByVal strFieldName As String) As String 'strFieldName example: $ClientID 
-        Dim strAppDir As String = My.Application.Info.DirectoryPath
         On Error Resume Next
         Dim strPG As String
         strPG = TELTANORGlobal.TELTANORPathDataRoot & "\Updates\package.txt"
@@ -222,7 +221,6 @@ Public Class TELTANORExceptionManager
             msg.Append(osInfo)
             msg.Append("|")
             Dim trgetAssy As String = ex.TargetSite.Module.FullyQualifiedName
-            Dim pth As String = Path.GetDirectoryName(trgetAssy)
             Dim Assy As String = Path.GetFileName(trgetAssy)
             Dim strAppName As String = TELTANORGlobal.ApplicationFriendlyName
             If String.IsNullOrEmpty(strAppName) Then strAppName = Assy
@@ -333,11 +331,9 @@ Public Class TELTANORExceptionManager
             'current is IE mid 60010 empty firefox 65519 Characters
 
             'field controlling the size 
-            actCHARMAX = 65519
             actCHARMAX = 15000
             ' The limit applies to the whole URL, prefix included, so the report text gets
-            ' slightly fewer than 15000 characters. Only the later assignment of 15000 takes
-            ' effect.
+            ' slightly fewer than 15000 characters.
             If reqMsg.Length > actCHARMAX Then reqMsg = reqMsg.Substring(0, actCHARMAX)
             Dim req As HttpWebRequest = WebRequest.Create(reqMsg)
             ' A non-success status makes GetResponse throw, which lands in the Catch, where that
@@ -362,17 +358,14 @@ Public Class TELTANORExceptionManager
     ''' remains.
     ''' </summary>
     Public Shared Sub AddProgrammerDefinedInfo(ByVal key As String, ByVal info As Object, Optional ByVal ClearPreviousInformation As Boolean = False)
-        Dim d As Dictionary(Of String, Object) = _ProgrammerDefinedInfo
         If ClearPreviousInformation Then
             ClearProgrammerDefinedInfo()
         End If
         If _ProgrammerDefinedInfo.ContainsKey(key) Then Return
         _ProgrammerDefinedInfo.Add(key, info)
-        d = Nothing
     End Sub
     Private Shared Function GetLogFilePath() As String
-        Dim s As String = TELTANORGlobal.TELTANORPathDataQCCUser & "\temp\Exceptions.log"
-        Return s
+        Return TELTANORGlobal.TELTANORPathDataQCCUser & "\temp\Exceptions.log"
     End Function
 
     Private Shared Sub GetWindowsInfo()

@@ -40,7 +40,6 @@ Public Class TELTANORFormPrinter
     ''' </summary>
     ''' <remarks></remarks>
     Private Shared Sub PrepareFootNote()
-        Dim theName2 As String = Nothing
         Dim sb As New System.Text.StringBuilder()
         Dim theCur_user As String = Nothing
         Dim theCur_userDinoAndName As String = Nothing
@@ -139,7 +138,7 @@ Public Class TELTANORFormPrinter
     ''' <remarks></remarks>
     Private Shared Sub PrinterSelectionResponseReceived(ByVal sender As Object, ByVal e As System.EventArgs, ByVal dialogResult As System.Windows.Forms.DialogResult)
         PrinterSelectorResponded = True
-        shouldPrint = If(dialogResult = DialogResult.OK, True, False)
+        shouldPrint = (dialogResult = DialogResult.OK)
     End Sub
     Private Shared PauseForTimer As Boolean
 #End Region

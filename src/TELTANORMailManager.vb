@@ -1,5 +1,4 @@
 Imports System.Net.Mail
-Imports System.Security.Cryptography
 
 Imports LorroZo.TELTANORNetShared
 
@@ -11,9 +10,6 @@ Public Class TELTANORMailManager
         End Get
     End Property
     Public Shared Function SendMail(senderEmail As String, addressee As String, subject As String, Msg As String) As Boolean
-        Dim flgSent As Boolean = False
-        Dim blnSendCopyToTELTANOR As Boolean = False
-        Dim emailCopyLogged As Boolean = False
         Try
             ' Set before the message is built, so IsBusy stays True for the whole send; both exits
             ' clear it.
