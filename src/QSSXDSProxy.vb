@@ -1654,34 +1654,34 @@ LoadCtlFromMFError:
         Dim strRootDirectory As String = TELTANORGlobal.TELTANORPathDataQCCUser + "\MasterFiles\"
         Dim FullFile As String = strRootDirectory + BuildMFName(SelectionParamsDictionary) + ".txt"
         Dim lineReturnValue As IMasterfileRetriever
-        Dim v As Object = Nothing
-        Dim slice As System.Type = Nothing
+        Dim keyFields As Object = Nothing
+        Dim recordType As System.Type = Nothing
         Dim key As String
         Dim sliceStr As String = ""
         Dim portionOfVar As String = ""
         Dim usingKeyFields As Boolean = False
 
-        ' v starts as a list-display object made by the creation chain below; a KeyFieldsNET entry
-        ' in the parameters replaces it.
+        ' keyFields starts as a list-display object made by the creation chain below; a
+        ' KeyFieldsNET entry in the parameters replaces it.
         Try
             Dim t As Type = Type.GetTypeFromProgID("QSSXDS.cUDTListDataNET")
-            v = Activator.CreateInstance(t)
+            keyFields = Activator.CreateInstance(t)
         Catch ex As Exception
         End Try
 
         'at this point,  if still nothing then need to use GetObject
         Try
-            If v Is Nothing Then
-                v = GetObject(, "QSSXDS.cUDTListDataNET")
+            If keyFields Is Nothing Then
+                keyFields = GetObject(, "QSSXDS.cUDTListDataNET")
             End If
         Catch ex As Exception
         End Try
 
         Try
 
-            If v Is Nothing Then
+            If keyFields Is Nothing Then
                 Try
-                    v = CreateObject("QSSXDS.cUDTListDataNET")
+                    keyFields = CreateObject("QSSXDS.cUDTListDataNET")
                 Catch ex As Exception
                     'we know will not work
                 End Try
@@ -1716,7 +1716,7 @@ LoadCtlFromMFError:
                 ' With KeyFieldsNET the key is built from up to four fields of each record;
                 ' without it, every record is keyed by its position.
                 If SelectionParamsDictionary.ContainsKey("KeyFieldsNET") Then
-                    v = SelectionParamsDictionary("KeyFieldsNET")
+                    keyFields = SelectionParamsDictionary("KeyFieldsNET")
                     usingKeyFields = True
                 End If
 
@@ -1727,7 +1727,7 @@ LoadCtlFromMFError:
                     ' The record type comes from the first record and is reused for every
                     ' reflection lookup, so StringToObject must return the same type for every
                     ' record.
-                    If slice Is Nothing Then slice = lineReturnValue.GetType
+                    If recordType Is Nothing Then recordType = lineReturnValue.GetType
 
                     strCounter += intLineLen
 
@@ -1737,46 +1737,46 @@ LoadCtlFromMFError:
                         portionOfVar = String.Empty
                         sliceStr = String.Empty
 
-                        If v.strFieldName1 <> "" Then
-                            If v.strFormat1 = "" Then
+                        If keyFields.strFieldName1 <> "" Then
+                            If keyFields.strFormat1 = "" Then
                                 ' GetField finds public fields only and returns Nothing for an
                                 ' unknown name. A wrong strFieldName therefore makes GetValue
                                 ' throw, and the whole call ends in the catch below.
-                                sliceStr = sliceStr & GetPortionOfVar(1, v, slice.GetField(v.strFieldName1).GetValue(lineReturnValue).ToString) & v.strDelimiter1
+                                sliceStr = sliceStr & GetPortionOfVar(1, keyFields, recordType.GetField(keyFields.strFieldName1).GetValue(lineReturnValue).ToString) & keyFields.strDelimiter1
                             Else
                                 ' With a format, Val turns the cut portion into a number before
                                 ' formatting. Example: "  00042X" with start 3 and length 5 gives
                                 ' "00042"; format "000000" gives "000042"; delimiter "-" makes
                                 ' "000042-".
-                                portionOfVar = GetPortionOfVar(1, v, slice.GetField(v.strFieldName1).GetValue(lineReturnValue).ToString)
-                                sliceStr = sliceStr & Format(Val(portionOfVar), v.strFormat1) & v.strDelimiter1
+                                portionOfVar = GetPortionOfVar(1, keyFields, recordType.GetField(keyFields.strFieldName1).GetValue(lineReturnValue).ToString)
+                                sliceStr = sliceStr & Format(Val(portionOfVar), keyFields.strFormat1) & keyFields.strDelimiter1
                             End If
                         End If
 
-                        If v.strFieldName2 <> "" Then
-                            If v.strFormat2 = "" Then
-                                sliceStr = sliceStr & GetPortionOfVar(2, v, slice.GetField(v.strFieldName2).GetValue(lineReturnValue).ToString) & v.strDelimiter2
+                        If keyFields.strFieldName2 <> "" Then
+                            If keyFields.strFormat2 = "" Then
+                                sliceStr = sliceStr & GetPortionOfVar(2, keyFields, recordType.GetField(keyFields.strFieldName2).GetValue(lineReturnValue).ToString) & keyFields.strDelimiter2
                             Else
-                                portionOfVar = GetPortionOfVar(2, v, slice.GetField(v.strFieldName2).GetValue(lineReturnValue).ToString)
-                                sliceStr = sliceStr & Format(Val(portionOfVar), v.strFormat2) & v.strDelimiter2
+                                portionOfVar = GetPortionOfVar(2, keyFields, recordType.GetField(keyFields.strFieldName2).GetValue(lineReturnValue).ToString)
+                                sliceStr = sliceStr & Format(Val(portionOfVar), keyFields.strFormat2) & keyFields.strDelimiter2
                             End If
                         End If
 
-                        If v.strFieldName3 <> "" Then
-                            If v.strFormat3 = "" Then
-                                sliceStr = sliceStr & GetPortionOfVar(3, v, slice.GetField(v.strFieldName3).GetValue(lineReturnValue).ToString) & v.strDelimiter3
+                        If keyFields.strFieldName3 <> "" Then
+                            If keyFields.strFormat3 = "" Then
+                                sliceStr = sliceStr & GetPortionOfVar(3, keyFields, recordType.GetField(keyFields.strFieldName3).GetValue(lineReturnValue).ToString) & keyFields.strDelimiter3
                             Else
-                                portionOfVar = GetPortionOfVar(3, v, slice.GetField(v.strFieldName3).GetValue(lineReturnValue).ToString)
-                                sliceStr = sliceStr & Format(Val(portionOfVar), v.strFormat3) & v.strDelimiter3
+                                portionOfVar = GetPortionOfVar(3, keyFields, recordType.GetField(keyFields.strFieldName3).GetValue(lineReturnValue).ToString)
+                                sliceStr = sliceStr & Format(Val(portionOfVar), keyFields.strFormat3) & keyFields.strDelimiter3
                             End If
                         End If
 
-                        If v.strFieldName4 <> "" Then
-                            If v.strformat4 = "" Then
-                                sliceStr = sliceStr & GetPortionOfVar(4, v, slice.GetField(v.strFieldName4).GetValue(lineReturnValue).ToString) & v.strDelimiter4
+                        If keyFields.strFieldName4 <> "" Then
+                            If keyFields.strformat4 = "" Then
+                                sliceStr = sliceStr & GetPortionOfVar(4, keyFields, recordType.GetField(keyFields.strFieldName4).GetValue(lineReturnValue).ToString) & keyFields.strDelimiter4
                             Else
-                                portionOfVar = GetPortionOfVar(4, v, slice.GetField(v.strFieldName4).GetValue(lineReturnValue).ToString)
-                                sliceStr = sliceStr & Format(Val(portionOfVar), v.strformat4) & v.strDelimiter4
+                                portionOfVar = GetPortionOfVar(4, keyFields, recordType.GetField(keyFields.strFieldName4).GetValue(lineReturnValue).ToString)
+                                sliceStr = sliceStr & Format(Val(portionOfVar), keyFields.strformat4) & keyFields.strDelimiter4
                             End If
                         End If
 
@@ -1804,7 +1804,7 @@ LoadCtlFromMFError:
             TELTANORGlobal.__ClientServerStatusCallBack.NotifyClient(GetType(QSSXDSProxy), "ReturnMFAsCollection - Problem setting extract paramaters" & ex.StackTrace)
 
             MsgBox("ReturnMFAsObjectDictionary - Error trying to create object dictionary - probably an invalid field name." & vbNewLine _
-            & "Record:" & slice?.FullName & "  Fieldname1:" & v.strFieldName1 & "  Fieldname2:" & v.strFieldName2 & "  Fieldname3:" & v.strFieldName3 & "  Fieldname4:" & v.strFieldName4 & vbNewLine _
+            & "Record:" & recordType?.FullName & "  Fieldname1:" & keyFields.strFieldName1 & "  Fieldname2:" & keyFields.strFieldName2 & "  Fieldname3:" & keyFields.strFieldName3 & "  Fieldname4:" & keyFields.strFieldName4 & vbNewLine _
             & "Error Msg:" & If(ex.InnerException, ex).ToString(), MsgBoxStyle.Critical, "ReturnMFAsObjectDictionary - Error")
             Return Nothing
         End Try
@@ -1836,7 +1836,7 @@ LoadCtlFromMFError:
 
 
         Dim line As IMasterfileRetriever
-        Dim slice As System.Type = Nothing
+        Dim recordType As System.Type = Nothing
         Dim PathDataTable As New DataTable
         Dim row As DataRow
         PathDataTable.Clear()
@@ -1873,15 +1873,15 @@ LoadCtlFromMFError:
                 For lngCounter1 = 0 To lngCounter3 - 1
                     Try
                         line = targetObject.StringToObject(strBuff.Substring(strCounter, intLineLen), DataFormatString)
-                        If slice Is Nothing Then slice = line.GetType
+                        If recordType Is Nothing Then recordType = line.GetType
                         row = PathDataTable.NewRow()
                         Try
-                            row("Value") = slice.GetField(FieldNameToUseForValue).GetValue(line).ToString
+                            row("Value") = recordType.GetField(FieldNameToUseForValue).GetValue(line).ToString
                         Catch ex As Exception
                         End Try
                         Try
                             ' Example: value "01" and description "Main" give "01 - Main".
-                            row("Description") = slice.GetField(FieldNameToUseForValue).GetValue(line).ToString & " - " & slice.GetField(FieldNameToUseForDesc).GetValue(line).ToString
+                            row("Description") = recordType.GetField(FieldNameToUseForValue).GetValue(line).ToString & " - " & recordType.GetField(FieldNameToUseForDesc).GetValue(line).ToString
                         Catch ex As Exception
 
                         End Try
@@ -1907,7 +1907,7 @@ LoadCtlFromMFError:
             TELTANORGlobal.__ClientServerStatusCallBack.NotifyClient(GetType(QSSXDSProxy), "ReturnMFAsDataTable - Problem setting extract paramaters" & ex.StackTrace)
 
             MsgBox("ReturnMFAsDataTable - Error trying to create object dictionary - probably an invalid field name." & vbNewLine _
-            & "Record:" & slice?.FullName & vbNewLine _
+            & "Record:" & recordType?.FullName & vbNewLine _
             & "Error Msg:" & If(ex.InnerException, ex).ToString(), MsgBoxStyle.Critical, "ReturnMFAsObjectDictionary - Error")
             Return Nothing
         End Try
@@ -2277,7 +2277,7 @@ LoadCtlFromMFError:
         Dim DisplayValue() As String = Nothing
         Dim DisplayDesc() As String = Nothing
 
-        Dim circ() As String = Nothing
+        Dim pairs() As String = Nothing
 
         Try
             Dim pos As Integer, arrayCounter As Integer
@@ -2306,7 +2306,7 @@ LoadCtlFromMFError:
 
                 'parse array (| delimited)
                 If Len(strbufftemp) >= 1 Then
-                    circ = Split(strBuff, "|")
+                    pairs = Split(strBuff, "|")
 
                     arrayCounter = 0
 
@@ -2316,16 +2316,16 @@ LoadCtlFromMFError:
                         ' "A|Apple|B|Banana|" splits into 5 parts with UBound 4, so both arrays
                         ' get indices 0-3. Slot 0 is blank, the pairs fill 1-2, and slot 3 is
                         ' trimmed below.
-                        ReDim DisplayValue(UBound(circ) / 2 + 1)
-                        ReDim DisplayDesc(UBound(circ) / 2 + 1)
+                        ReDim DisplayValue(UBound(pairs) / 2 + 1)
+                        ReDim DisplayDesc(UBound(pairs) / 2 + 1)
                         DisplayValue(arrayCounter) = ""
                         DisplayDesc(arrayCounter) = ""
                         arrayCounter = arrayCounter + 1
                     Else
                         ' Example without the blank: the same 5 parts give indices 0-2; the pairs
                         ' fill 0-1 and slot 2 is trimmed below.
-                        ReDim DisplayValue(UBound(circ) / 2)
-                        ReDim DisplayDesc(UBound(circ) / 2)
+                        ReDim DisplayValue(UBound(pairs) / 2)
+                        ReDim DisplayDesc(UBound(pairs) / 2)
 
                         pos = 0
 
@@ -2333,9 +2333,9 @@ LoadCtlFromMFError:
 
                     'do masterfile one slice at a time
 
-                    For lngCounter1 = pos To (UBound(circ) - 1) Step 2
-                        DisplayValue(arrayCounter) = CStr(circ(lngCounter1))
-                        DisplayDesc(arrayCounter) = CStr(circ(lngCounter1 + 1))
+                    For lngCounter1 = pos To (UBound(pairs) - 1) Step 2
+                        DisplayValue(arrayCounter) = CStr(pairs(lngCounter1))
+                        DisplayDesc(arrayCounter) = CStr(pairs(lngCounter1 + 1))
                         arrayCounter = arrayCounter + 1
                     Next lngCounter1
 

@@ -43,16 +43,16 @@ Public Class TELTANORCommandLineParser
     Public Shared Function ParseCmdLineString(ByVal CmdLineString As String) As Boolean
         Try
             Dim allLines = Split(CmdLineString, _Delimiter)
-            Dim _cmdLine As CmdLineArg
+            Dim arg As CmdLineArg
             For Each line In allLines
                 line = Trim(line)
-                _cmdLine = ProcessCmdLine(line)
+                arg = ProcessCmdLine(line)
                 ' Segments without "=" come back with both fields Nothing and are skipped. "a="
                 ' adds "a" with an empty value, and "=b" adds an empty name.
-                If _cmdLine.ArgName IsNot Nothing AndAlso _cmdLine.argValue IsNot Nothing Then
+                If arg.ArgName IsNot Nothing AndAlso arg.argValue IsNot Nothing Then
                     ' Dictionary.Add throws on a repeated name, which surfaces as the exception
                     ' below, and pairs added before it stay in the dictionary.
-                    _Dic.Add(_cmdLine.ArgName, _cmdLine.argValue)
+                    _Dic.Add(arg.ArgName, arg.argValue)
                 End If
             Next line
             Return True
@@ -68,12 +68,12 @@ Public Class TELTANORCommandLineParser
     Public Shared Function ParseCmdLineString() As Boolean
         Try
             Dim allLines = Split(_TextToParse, _Delimiter)
-            Dim _cmdLine As CmdLineArg
+            Dim arg As CmdLineArg
             For Each line In allLines
                 line = Trim(line)
-                _cmdLine = ProcessCmdLine(line)
-                If _cmdLine.ArgName IsNot Nothing AndAlso _cmdLine.argValue IsNot Nothing Then
-                    _Dic.Add(_cmdLine.ArgName, _cmdLine.argValue)
+                arg = ProcessCmdLine(line)
+                If arg.ArgName IsNot Nothing AndAlso arg.argValue IsNot Nothing Then
+                    _Dic.Add(arg.ArgName, arg.argValue)
                 End If
             Next line
             Return True
@@ -87,17 +87,17 @@ Public Class TELTANORCommandLineParser
     Private Shared Function ProcessCmdLine(ByVal cmdLine As String) As CmdLineArg
 
         Dim index As Integer
-        Dim argNm As CmdLineArg
+        Dim arg As CmdLineArg
 
         ' Only the first "=" splits, so "a=b=c" gives name "a" and value "b=c".
         Try : index = cmdLine.IndexOf("=") : Catch ex As Exception : End Try
         Try
             ' With no "=", index is -1 and Substring throws. The catch leaves both fields Nothing.
-            argNm.ArgName = Trim(cmdLine.Substring(0, index))
-            argNm.argValue = Trim(cmdLine.Substring(index + 1))
+            arg.ArgName = Trim(cmdLine.Substring(0, index))
+            arg.argValue = Trim(cmdLine.Substring(index + 1))
         Catch ex As Exception
         End Try
-        Return argNm
+        Return arg
 
     End Function
 

@@ -197,13 +197,13 @@ Public Class TELTANORExceptionManager
     Public Shared Function GetExceptionDetail(ByVal ex As Exception) As String
         Dim msg As New StringBuilder
         Try
-            Dim x As TELTANORException = TELTANORException.FromException(ex)
-            With x
+            Dim teltanorEx As TELTANORException = TELTANORException.FromException(ex)
+            With teltanorEx
                 .UniqueID = .UniqueID & "|" & GenerateUniqueID()
             End With
             GetWindowsInfo()
             msg.Append(_WindowsUserName & "|")
-            msg.Append(TELTANORException.GenerateLogEntry(x))
+            msg.Append(TELTANORException.GenerateLogEntry(teltanorEx))
             If _ProgrammerDefinedInfo.Count > 0 Then
                 For Each pkvp As KeyValuePair(Of String, Object) In _ProgrammerDefinedInfo
                     msg.AppendLine(pkvp.Key & " = " & pkvp.Value.ToString)
@@ -220,14 +220,14 @@ Public Class TELTANORExceptionManager
             End Try
             msg.Append(osInfo)
             msg.Append("|")
-            Dim trgetAssy As String = ex.TargetSite.Module.FullyQualifiedName
-            Dim Assy As String = Path.GetFileName(trgetAssy)
+            Dim targetModulePath As String = ex.TargetSite.Module.FullyQualifiedName
+            Dim targetFileName As String = Path.GetFileName(targetModulePath)
             Dim strAppName As String = TELTANORGlobal.ApplicationFriendlyName
-            If String.IsNullOrEmpty(strAppName) Then strAppName = Assy
-            Dim strVersion As String = FileVersionInfo.GetVersionInfo(trgetAssy).FileVersion
+            If String.IsNullOrEmpty(strAppName) Then strAppName = targetFileName
+            Dim strVersion As String = FileVersionInfo.GetVersionInfo(targetModulePath).FileVersion
             ' Without a friendly name, drops the last four characters, assuming a dot plus a
             ' three-letter extension: "Grades.dll" gives "Grades".
-            If strAppName = Assy Then strAppName = Assy.Substring(0, Assy.Length - 4) 'Remove the .DLL or .EXE
+            If strAppName = targetFileName Then strAppName = targetFileName.Substring(0, targetFileName.Length - 4) 'Remove the .DLL or .EXE
 
             msg.AppendLine(strAppName)
             msg.Append("|")
@@ -235,7 +235,7 @@ Public Class TELTANORExceptionManager
             msg.Append("|")
             msg.AppendLine(TELTANORGlobal.__TELTANORPathDataRoot & "\log\")
             msg.Append("|")
-            msg.AppendLine(trgetAssy)
+            msg.AppendLine(targetModulePath)
         Catch ex2 As Exception
         End Try
         Return msg.ToString
@@ -245,8 +245,8 @@ Public Class TELTANORExceptionManager
         Dim msg As New StringBuilder
         Try
 
-            Dim er As System.OperatingSystem = Environment.OSVersion
-            msg.Append(er.VersionString)
+            Dim os As System.OperatingSystem = Environment.OSVersion
+            msg.Append(os.VersionString)
 
         Catch ex As Exception
         End Try
@@ -296,8 +296,8 @@ Public Class TELTANORExceptionManager
     End Function
 
     Public Shared Function EmailException(ByVal ex As Exception) As Boolean
-        Dim slt As String = String.Empty
-        Return EmailException(ex:=ex, opInfo:=slt)
+        Dim opInfo As String = String.Empty
+        Return EmailException(ex:=ex, opInfo:=opInfo)
     End Function
 
     Public Shared Function EmailException(ByVal ex As Exception, ByRef opInfo As String) As Boolean
@@ -321,12 +321,12 @@ Public Class TELTANORExceptionManager
             Dim msg As New StringBuilder
 
             msg.AppendLine(GetExceptionDetail(ex))
-            Dim purposedMsg As String = msg.ToString
-            opInfo = purposedMsg
-            purposedMsg = URLEncodeMessage(purposedMsg)
+            Dim reportMsg As String = msg.ToString
+            opInfo = reportMsg
+            reportMsg = URLEncodeMessage(reportMsg)
             ' The encoded report is appended straight after the trailing "|" of the request URL,
             ' so the whole report travels in the query string of a GET request, over HTTPS.
-            Dim reqMsg As String = _REQUESTURL & purposedMsg
+            Dim reqMsg As String = _REQUESTURL & reportMsg
             Dim actCHARMAX As Integer
             'current is IE mid 60010 empty firefox 65519 Characters
 

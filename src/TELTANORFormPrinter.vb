@@ -130,7 +130,7 @@ Public Class TELTANORFormPrinter
     End Function
     Private Shared PrinterSelectorResponded As Boolean
     Private Shared shouldPrint As Boolean = False
-    Private Shared WithEvents t As New Timer()
+    Private Shared WithEvents pauseTimer As New Timer()
     ''' <summary>
     ''' The dialog result of printer selection should be ok if we are ready to print!
     ''' </summary>
@@ -185,11 +185,11 @@ Public Class TELTANORFormPrinter
                     ' shouldPrint is true only when the dialog answered OK, so a cancel returns
                     ' False without printing.
                     If Not shouldPrint Then Return False ' selection canceled
-                    ' The one-shot timer holds the loop for about one second. Only t_Tick clears
+                    ' The one-shot timer holds the loop for about one second. Only pauseTimer_Tick clears
                     ' PauseForTimer, so the loop cannot end before the first tick.
                     PauseForTimer = True
-                    t.Interval = 1000
-                    t.Start()
+                    pauseTimer.Interval = 1000
+                    pauseTimer.Start()
                     Do While PauseForTimer
                         Application.DoEvents()
                     Loop
@@ -392,9 +392,9 @@ Public Class TELTANORFormPrinter
 
 #Region "Timer"
 
-    Private Shared Sub t_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles t.Tick
+    Private Shared Sub pauseTimer_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles pauseTimer.Tick
         ' Stopping the timer here makes each Start produce exactly one tick.
-        t.Stop()
+        pauseTimer.Stop()
         PauseForTimer = False
     End Sub
 #End Region

@@ -15,15 +15,15 @@ Public Class TELTANORMailManager
             ' clear it.
             _isBusy = True
             ' The message and the client are disposed when the send ends, either way.
-            Using EmailManager As New System.Net.Mail.MailMessage()
-                EmailManager.From = New MailAddress(senderEmail)
-                EmailManager.To.Add(addressee)
-                EmailManager.Subject = subject
-                EmailManager.Body = Msg
+            Using message As New System.Net.Mail.MailMessage()
+                message.From = New MailAddress(senderEmail)
+                message.To.Add(addressee)
+                message.Subject = subject
+                message.Body = Msg
                 Using smtpClient As New SmtpClient("smtp.example")
                     ' Send blocks until the server answers. Any exception, including a malformed or
                     ' empty sender or recipient address, ends in the catch and returns False.
-                    smtpClient.Send(EmailManager)
+                    smtpClient.Send(message)
                 End Using
             End Using
             _isBusy = False
