@@ -13,13 +13,6 @@ Partial Public NotInheritable Class TELTANORClass
     'to the Control Center, it needs its own independent connection. Otherwise
     'it garbles the connection for everybody - Program Instance ID's get lost...
     Private Shared WithEvents _XDSMessage As QSSXDS.XDSMessage
-    ''' <summary>
-    ''' Set by HelpAddRequest to the request type the caller gave; the Request and RequestAppMod
-    ''' fields next to it are not written in this class.
-    ''' </summary>
-    Private Shared _RequestType As String
-    Private Shared _RequestMsg As String
-    Private Shared _RequestAppMod As Integer
     Private Shared _ShowNewVideos As Boolean
     ''' <summary>
     ''' Set True when an XDS call fails with a server-gone error or the alive timer finds the
@@ -375,16 +368,12 @@ Partial Public NotInheritable Class TELTANORClass
     ''' </summary>
     Public Shared Sub HelpFindKey(ByRef HelpManual As HelpManualsNET, ByRef HelpKey As String,
                                   ByRef HelpKeyType As HelpKeyTypeNET, ByRef FullHelpKey As String)
-        Try
-            Try  'ignore errors, but we should probably do something better than this...
-                Dim str As String = HelpManualsEnumToString(HelpManual)
-                Dim strKeyType As String = HelpKeyTypeEnumToString(HelpKeyType)
-                HelpFindKey(str, HelpKey, strKeyType, FullHelpKey)
-                HelpManual = HelpManualsEnumFromString(str)
-                HelpKeyType = HelpKeyTypeEnumFromString(strKeyType)
-            Catch ex As Exception
-
-            End Try
+        Try  'ignore errors, but we should probably do something better than this...
+            Dim str As String = HelpManualsEnumToString(HelpManual)
+            Dim strKeyType As String = HelpKeyTypeEnumToString(HelpKeyType)
+            HelpFindKey(str, HelpKey, strKeyType, FullHelpKey)
+            HelpManual = HelpManualsEnumFromString(str)
+            HelpKeyType = HelpKeyTypeEnumFromString(strKeyType)
         Catch ex As Exception
 
         End Try

@@ -254,8 +254,6 @@ Public Class TELTANORFormPrinter
                 mg.Dispose()
                 ' print the form
                 _formPrinter.Print()
-                ' cleanup
-                g.Dispose()
                 Return True
             End With
         Catch ex As Exception
